@@ -1,0 +1,4 @@
+Partial Class Ixralia
+    Inherits System.Windows.Forms.Form
+
+End Class

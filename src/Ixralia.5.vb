@@ -1,0 +1,6 @@
+Imports VB = Microsoft.VisualBasic
+Imports System
+Partial Public Class Ixralia
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,6 @@
+Partial Public Class Ixralia
+
+    Inherits System.Windows.Forms.Form
+
+
+End Class
