@@ -641,6 +641,901 @@ Partial Class Ixralia
     Friend WithEvents DataColumn64 As System.Data.DataColumn
     Friend WithEvents Sumptable As System.Data.DataTable
 
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Menustrip1 = New System.Windows.Forms.MenuStrip()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.IconsToolstrip = New System.Windows.Forms.ToolStrip()
+        Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton()
+        Me.Maintab = New System.Windows.Forms.TabControl()
+        Me.Generaltab = New System.Windows.Forms.TabPage()
+        Me.Txttitle1 = New System.Windows.Forms.TextBox()
+        Me.Txttitle2 = New System.Windows.Forms.TextBox()
+        Me.GroupBoxunits = New System.Windows.Forms.GroupBox()
+        Me.ChkUS = New System.Windows.Forms.CheckBox()
+        Me.Chkmetric = New System.Windows.Forms.CheckBox()
+        Me.Pipebox = New System.Windows.Forms.GroupBox()
+        Me.Lblpipe = New System.Windows.Forms.Label()
+        Me.Txtdinpipe = New System.Windows.Forms.TextBox()
+        Me.Lblpipslope = New System.Windows.Forms.Label()
+        Me.Txtpslope = New System.Windows.Forms.TextBox()
+        Me.Lblpeak = New System.Windows.Forms.Label()
+        Me.Peaktxt = New System.Windows.Forms.TextBox()
+        Me.Areatab = New System.Windows.Forms.TabPage()
+        Me.Lblslope = New System.Windows.Forms.Label()
+        Me.Txtslope = New System.Windows.Forms.TextBox()
+        Me.Lblimpn = New System.Windows.Forms.Label()
+        Me.Txtimpn = New System.Windows.Forms.TextBox()
+        Me.Lblpervn = New System.Windows.Forms.Label()
+        Me.Txtpervn = New System.Windows.Forms.TextBox()
+        Me.Lblimpdep = New System.Windows.Forms.Label()
+        Me.Txtimpdep = New System.Windows.Forms.TextBox()
+        Me.Lblpervdep = New System.Windows.Forms.Label()
+        Me.Txtpervdep = New System.Windows.Forms.TextBox()
+        Me.Lblmaxinf = New System.Windows.Forms.Label()
+        Me.Txtmaxinf = New System.Windows.Forms.TextBox()
+        Me.Lblmininf = New System.Windows.Forms.Label()
+        Me.Txtmininf = New System.Windows.Forms.TextBox()
+        Me.Lblinfdecay = New System.Windows.Forms.Label()
+        Me.Txtinfdecay = New System.Windows.Forms.TextBox()
+        Me.Lblinfregen = New System.Windows.Forms.Label()
+        Me.Txtinfregen = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Txtmaint = New System.Windows.Forms.TextBox()
+        Me.Buttsitereset = New System.Windows.Forms.Button()
+        Me.Othertab = New System.Windows.Forms.TabPage()
+        Me.PickUnitBox = New System.Windows.Forms.GroupBox()
+        Me.ListBox2 = New System.Windows.Forms.ListBox()
+        Me.HDplus = New System.Windows.Forms.GroupBox()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.HDModel1 = New System.Windows.Forms.Label()
+        Me.CustInsbox = New System.Windows.Forms.CheckBox()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Insertbox = New System.Windows.Forms.ComboBox()
+        Me.ChkInlets = New System.Windows.Forms.CheckBox()
+        Me.HDPreCheck = New System.Windows.Forms.CheckBox()
+        Me.HDSizelbl = New System.Windows.Forms.Label()
+        Me.HDPreCombo = New System.Windows.Forms.ComboBox()
+        Me.Scalebox = New System.Windows.Forms.GroupBox()
+        Me.Regresschk = New System.Windows.Forms.CheckBox()
+        Me.Finesbox = New System.Windows.Forms.GroupBox()
+        Me.SAchkbox = New System.Windows.Forms.CheckBox()
+        Me.HSLabbox = New System.Windows.Forms.GroupBox()
+        Me.Filterbox = New System.Windows.Forms.GroupBox()
+        Me.TsTextBox = New System.Windows.Forms.TextBox()
+        Me.HFFlowtxt = New System.Windows.Forms.TextBox()
+        Me.HFHDBox = New System.Windows.Forms.GroupBox()
+        Me.HFlbl = New System.Windows.Forms.Label()
+        Me.HFQ = New System.Windows.Forms.Label()
+        Me.HFTSS = New System.Windows.Forms.Label()
+        Me.HDlbl = New System.Windows.Forms.Label()
+        Me.HDQ = New System.Windows.Forms.Label()
+        Me.HDTSS = New System.Windows.Forms.Label()
+        Me.HDHFTot = New System.Windows.Forms.Label()
+        Me.TotHFHDQ = New System.Windows.Forms.Label()
+        Me.TotHFHDTSS = New System.Windows.Forms.Label()
+        Me.Dimtab = New System.Windows.Forms.TabPage()
+        Me.DimensionGridView = New System.Windows.Forms.DataGridView()
+        Me.ModelDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DiamDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DepthDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OilDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SedimentDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TotalVolumeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Dimdata = New System.Data.DataSet()
+        Me.Dimtable = New System.Data.DataTable()
+        Me.DataColumn19 = New System.Data.DataColumn()
+        Me.DataColumn20 = New System.Data.DataColumn()
+        Me.DataColumn21 = New System.Data.DataColumn()
+        Me.DataColumn22 = New System.Data.DataColumn()
+        Me.DataColumn23 = New System.Data.DataColumn()
+        Me.DataColumn24 = New System.Data.DataColumn()
+        Me.CADTab = New System.Windows.Forms.TabPage()
+        Me.PictureBoxcad = New System.Windows.Forms.PictureBox()
+        Me.Lblnote = New System.Windows.Forms.Label()
+        Me.Menustrip1.SuspendLayout()
+        Me.IconsToolstrip.SuspendLayout()
+        Me.Maintab.SuspendLayout()
+        Me.Generaltab.SuspendLayout()
+        Me.GroupBoxunits.SuspendLayout()
+        Me.Pipebox.SuspendLayout()
+        Me.Areatab.SuspendLayout()
+        Me.Othertab.SuspendLayout()
+        Me.PickUnitBox.SuspendLayout()
+        Me.HDplus.SuspendLayout()
+        Me.Scalebox.SuspendLayout()
+        Me.Finesbox.SuspendLayout()
+        Me.Filterbox.SuspendLayout()
+        Me.HFHDBox.SuspendLayout()
+        Me.Dimtab.SuspendLayout()
+        CType(Me.DimensionGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dimdata, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dimtable, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.CADTab.SuspendLayout()
+        CType(Me.PictureBoxcad, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Menustrip1
+        '
+        Me.Menustrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem})
+        Me.Menustrip1.Location = New System.Drawing.Point(0, 0)
+        Me.Menustrip1.Name = "Menustrip1"
+        Me.Menustrip1.Size = New System.Drawing.Size(800, 24)
+        Me.Menustrip1.TabIndex = 0
+        '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Text = "&Help"
+        '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Text = "&About"
+        '
+        'IconsToolstrip
+        '
+        Me.IconsToolstrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton7})
+        Me.IconsToolstrip.Location = New System.Drawing.Point(0, 24)
+        Me.IconsToolstrip.Name = "IconsToolstrip"
+        Me.IconsToolstrip.Size = New System.Drawing.Size(800, 25)
+        Me.IconsToolstrip.TabIndex = 1
+        '
+        'ToolStripButton7
+        '
+        Me.ToolStripButton7.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton7.Name = "ToolStripButton7"
+        Me.ToolStripButton7.Text = "Minimize"
+        '
+        'Maintab
+        '
+        Me.Maintab.Controls.Add(Me.Generaltab)
+        Me.Maintab.Controls.Add(Me.Areatab)
+        Me.Maintab.Controls.Add(Me.Othertab)
+        Me.Maintab.Controls.Add(Me.Dimtab)
+        Me.Maintab.Controls.Add(Me.CADTab)
+        Me.Maintab.Location = New System.Drawing.Point(0, 52)
+        Me.Maintab.Name = "Maintab"
+        Me.Maintab.SelectedIndex = 0
+        Me.Maintab.Size = New System.Drawing.Size(800, 500)
+        Me.Maintab.TabIndex = 2
+        '
+        'Generaltab
+        '
+        Me.Generaltab.Controls.Add(Me.Txttitle1)
+        Me.Generaltab.Controls.Add(Me.Txttitle2)
+        Me.Generaltab.Controls.Add(Me.GroupBoxunits)
+        Me.Generaltab.Controls.Add(Me.Pipebox)
+        Me.Generaltab.Location = New System.Drawing.Point(4, 22)
+        Me.Generaltab.Name = "Generaltab"
+        Me.Generaltab.Size = New System.Drawing.Size(792, 474)
+        Me.Generaltab.TabIndex = 0
+        Me.Generaltab.Text = "General"
+        '
+        'Txttitle1
+        '
+        Me.Txttitle1.Location = New System.Drawing.Point(20, 20)
+        Me.Txttitle1.Name = "Txttitle1"
+        Me.Txttitle1.Size = New System.Drawing.Size(500, 20)
+        Me.Txttitle1.TabIndex = 0
+        '
+        'Txttitle2
+        '
+        Me.Txttitle2.Location = New System.Drawing.Point(20, 50)
+        Me.Txttitle2.Name = "Txttitle2"
+        Me.Txttitle2.Size = New System.Drawing.Size(500, 20)
+        Me.Txttitle2.TabIndex = 1
+        '
+        'GroupBoxunits
+        '
+        Me.GroupBoxunits.Controls.Add(Me.ChkUS)
+        Me.GroupBoxunits.Controls.Add(Me.Chkmetric)
+        Me.GroupBoxunits.Location = New System.Drawing.Point(20, 90)
+        Me.GroupBoxunits.Name = "GroupBoxunits"
+        Me.GroupBoxunits.Size = New System.Drawing.Size(200, 80)
+        Me.GroupBoxunits.TabIndex = 2
+        Me.GroupBoxunits.TabStop = False
+        Me.GroupBoxunits.Text = "Units"
+        '
+        'ChkUS
+        '
+        Me.ChkUS.Checked = True
+        Me.ChkUS.Location = New System.Drawing.Point(15, 20)
+        Me.ChkUS.Name = "ChkUS"
+        Me.ChkUS.Size = New System.Drawing.Size(150, 20)
+        Me.ChkUS.TabIndex = 0
+        Me.ChkUS.Text = "US"
+        '
+        'Chkmetric
+        '
+        Me.Chkmetric.Location = New System.Drawing.Point(15, 45)
+        Me.Chkmetric.Name = "Chkmetric"
+        Me.Chkmetric.Size = New System.Drawing.Size(150, 20)
+        Me.Chkmetric.TabIndex = 1
+        Me.Chkmetric.Text = "Metric"
+        '
+        'Pipebox
+        '
+        Me.Pipebox.Controls.Add(Me.Lblpipe)
+        Me.Pipebox.Controls.Add(Me.Txtdinpipe)
+        Me.Pipebox.Controls.Add(Me.Lblpipslope)
+        Me.Pipebox.Controls.Add(Me.Txtpslope)
+        Me.Pipebox.Controls.Add(Me.Lblpeak)
+        Me.Pipebox.Controls.Add(Me.Peaktxt)
+        Me.Pipebox.Location = New System.Drawing.Point(240, 90)
+        Me.Pipebox.Name = "Pipebox"
+        Me.Pipebox.Size = New System.Drawing.Size(360, 110)
+        Me.Pipebox.TabIndex = 3
+        Me.Pipebox.TabStop = False
+        Me.Pipebox.Text = "Inlet Pipe"
+        '
+        'Lblpipe
+        '
+        Me.Lblpipe.Location = New System.Drawing.Point(10, 22)
+        Me.Lblpipe.Name = "Lblpipe"
+        Me.Lblpipe.Size = New System.Drawing.Size(200, 20)
+        Me.Lblpipe.TabIndex = 0
+        '
+        'Txtdinpipe
+        '
+        Me.Txtdinpipe.Location = New System.Drawing.Point(220, 20)
+        Me.Txtdinpipe.Name = "Txtdinpipe"
+        Me.Txtdinpipe.Size = New System.Drawing.Size(80, 20)
+        Me.Txtdinpipe.TabIndex = 1
+        '
+        'Lblpipslope
+        '
+        Me.Lblpipslope.Location = New System.Drawing.Point(10, 50)
+        Me.Lblpipslope.Name = "Lblpipslope"
+        Me.Lblpipslope.Size = New System.Drawing.Size(200, 20)
+        Me.Lblpipslope.TabIndex = 2
+        Me.Lblpipslope.Text = "Pipe Slope (%)"
+        '
+        'Txtpslope
+        '
+        Me.Txtpslope.Location = New System.Drawing.Point(220, 48)
+        Me.Txtpslope.Name = "Txtpslope"
+        Me.Txtpslope.Size = New System.Drawing.Size(80, 20)
+        Me.Txtpslope.TabIndex = 3
+        '
+        'Lblpeak
+        '
+        Me.Lblpeak.Location = New System.Drawing.Point(10, 78)
+        Me.Lblpeak.Name = "Lblpeak"
+        Me.Lblpeak.Size = New System.Drawing.Size(200, 20)
+        Me.Lblpeak.TabIndex = 4
+        '
+        'Peaktxt
+        '
+        Me.Peaktxt.Location = New System.Drawing.Point(220, 76)
+        Me.Peaktxt.Name = "Peaktxt"
+        Me.Peaktxt.Size = New System.Drawing.Size(80, 20)
+        Me.Peaktxt.TabIndex = 5
+        '
+        'Areatab
+        '
+        Me.Areatab.Controls.Add(Me.Lblslope)
+        Me.Areatab.Controls.Add(Me.Txtslope)
+        Me.Areatab.Controls.Add(Me.Lblimpn)
+        Me.Areatab.Controls.Add(Me.Txtimpn)
+        Me.Areatab.Controls.Add(Me.Lblpervn)
+        Me.Areatab.Controls.Add(Me.Txtpervn)
+        Me.Areatab.Controls.Add(Me.Lblimpdep)
+        Me.Areatab.Controls.Add(Me.Txtimpdep)
+        Me.Areatab.Controls.Add(Me.Lblpervdep)
+        Me.Areatab.Controls.Add(Me.Txtpervdep)
+        Me.Areatab.Controls.Add(Me.Lblmaxinf)
+        Me.Areatab.Controls.Add(Me.Txtmaxinf)
+        Me.Areatab.Controls.Add(Me.Lblmininf)
+        Me.Areatab.Controls.Add(Me.Txtmininf)
+        Me.Areatab.Controls.Add(Me.Lblinfdecay)
+        Me.Areatab.Controls.Add(Me.Txtinfdecay)
+        Me.Areatab.Controls.Add(Me.Lblinfregen)
+        Me.Areatab.Controls.Add(Me.Txtinfregen)
+        Me.Areatab.Controls.Add(Me.Label15)
+        Me.Areatab.Controls.Add(Me.Txtmaint)
+        Me.Areatab.Controls.Add(Me.Buttsitereset)
+        Me.Areatab.Location = New System.Drawing.Point(4, 22)
+        Me.Areatab.Name = "Areatab"
+        Me.Areatab.Size = New System.Drawing.Size(792, 474)
+        Me.Areatab.TabIndex = 1
+        Me.Areatab.Text = "Area"
+        '
+        'Lblslope
+        '
+        Me.Lblslope.Location = New System.Drawing.Point(20, 22)
+        Me.Lblslope.Name = "Lblslope"
+        Me.Lblslope.Size = New System.Drawing.Size(260, 20)
+        Me.Lblslope.TabIndex = 0
+        Me.Lblslope.Text = "Slope (%)"
+        '
+        'Txtslope
+        '
+        Me.Txtslope.Location = New System.Drawing.Point(290, 20)
+        Me.Txtslope.Name = "Txtslope"
+        Me.Txtslope.Size = New System.Drawing.Size(80, 20)
+        Me.Txtslope.TabIndex = 1
+        '
+        'Lblimpn
+        '
+        Me.Lblimpn.Location = New System.Drawing.Point(20, 52)
+        Me.Lblimpn.Name = "Lblimpn"
+        Me.Lblimpn.Size = New System.Drawing.Size(260, 20)
+        Me.Lblimpn.TabIndex = 2
+        Me.Lblimpn.Text = "Impervious n"
+        '
+        'Txtimpn
+        '
+        Me.Txtimpn.Location = New System.Drawing.Point(290, 50)
+        Me.Txtimpn.Name = "Txtimpn"
+        Me.Txtimpn.Size = New System.Drawing.Size(80, 20)
+        Me.Txtimpn.TabIndex = 3
+        '
+        'Lblpervn
+        '
+        Me.Lblpervn.Location = New System.Drawing.Point(20, 82)
+        Me.Lblpervn.Name = "Lblpervn"
+        Me.Lblpervn.Size = New System.Drawing.Size(260, 20)
+        Me.Lblpervn.TabIndex = 4
+        Me.Lblpervn.Text = "Pervious n"
+        '
+        'Txtpervn
+        '
+        Me.Txtpervn.Location = New System.Drawing.Point(290, 80)
+        Me.Txtpervn.Name = "Txtpervn"
+        Me.Txtpervn.Size = New System.Drawing.Size(80, 20)
+        Me.Txtpervn.TabIndex = 5
+        '
+        'Lblimpdep
+        '
+        Me.Lblimpdep.Location = New System.Drawing.Point(20, 112)
+        Me.Lblimpdep.Name = "Lblimpdep"
+        Me.Lblimpdep.Size = New System.Drawing.Size(260, 20)
+        Me.Lblimpdep.TabIndex = 6
+        '
+        'Txtimpdep
+        '
+        Me.Txtimpdep.Location = New System.Drawing.Point(290, 110)
+        Me.Txtimpdep.Name = "Txtimpdep"
+        Me.Txtimpdep.Size = New System.Drawing.Size(80, 20)
+        Me.Txtimpdep.TabIndex = 7
+        '
+        'Lblpervdep
+        '
+        Me.Lblpervdep.Location = New System.Drawing.Point(20, 142)
+        Me.Lblpervdep.Name = "Lblpervdep"
+        Me.Lblpervdep.Size = New System.Drawing.Size(260, 20)
+        Me.Lblpervdep.TabIndex = 8
+        '
+        'Txtpervdep
+        '
+        Me.Txtpervdep.Location = New System.Drawing.Point(290, 140)
+        Me.Txtpervdep.Name = "Txtpervdep"
+        Me.Txtpervdep.Size = New System.Drawing.Size(80, 20)
+        Me.Txtpervdep.TabIndex = 9
+        '
+        'Lblmaxinf
+        '
+        Me.Lblmaxinf.Location = New System.Drawing.Point(20, 172)
+        Me.Lblmaxinf.Name = "Lblmaxinf"
+        Me.Lblmaxinf.Size = New System.Drawing.Size(260, 20)
+        Me.Lblmaxinf.TabIndex = 10
+        '
+        'Txtmaxinf
+        '
+        Me.Txtmaxinf.Location = New System.Drawing.Point(290, 170)
+        Me.Txtmaxinf.Name = "Txtmaxinf"
+        Me.Txtmaxinf.Size = New System.Drawing.Size(80, 20)
+        Me.Txtmaxinf.TabIndex = 11
+        '
+        'Lblmininf
+        '
+        Me.Lblmininf.Location = New System.Drawing.Point(20, 202)
+        Me.Lblmininf.Name = "Lblmininf"
+        Me.Lblmininf.Size = New System.Drawing.Size(260, 20)
+        Me.Lblmininf.TabIndex = 12
+        '
+        'Txtmininf
+        '
+        Me.Txtmininf.Location = New System.Drawing.Point(290, 200)
+        Me.Txtmininf.Name = "Txtmininf"
+        Me.Txtmininf.Size = New System.Drawing.Size(80, 20)
+        Me.Txtmininf.TabIndex = 13
+        '
+        'Lblinfdecay
+        '
+        Me.Lblinfdecay.Location = New System.Drawing.Point(20, 232)
+        Me.Lblinfdecay.Name = "Lblinfdecay"
+        Me.Lblinfdecay.Size = New System.Drawing.Size(260, 20)
+        Me.Lblinfdecay.TabIndex = 14
+        Me.Lblinfdecay.Text = "Infiltration Decay Rate (1/s)"
+        '
+        'Txtinfdecay
+        '
+        Me.Txtinfdecay.Location = New System.Drawing.Point(290, 230)
+        Me.Txtinfdecay.Name = "Txtinfdecay"
+        Me.Txtinfdecay.Size = New System.Drawing.Size(80, 20)
+        Me.Txtinfdecay.TabIndex = 15
+        '
+        'Lblinfregen
+        '
+        Me.Lblinfregen.Location = New System.Drawing.Point(20, 262)
+        Me.Lblinfregen.Name = "Lblinfregen"
+        Me.Lblinfregen.Size = New System.Drawing.Size(260, 20)
+        Me.Lblinfregen.TabIndex = 16
+        Me.Lblinfregen.Text = "Infiltration Regeneration Rate (1/s)"
+        '
+        'Txtinfregen
+        '
+        Me.Txtinfregen.Location = New System.Drawing.Point(290, 260)
+        Me.Txtinfregen.Name = "Txtinfregen"
+        Me.Txtinfregen.Size = New System.Drawing.Size(80, 20)
+        Me.Txtinfregen.TabIndex = 17
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(20, 292)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(260, 20)
+        Me.Label15.TabIndex = 18
+        '
+        'Txtmaint
+        '
+        Me.Txtmaint.Location = New System.Drawing.Point(290, 290)
+        Me.Txtmaint.Name = "Txtmaint"
+        Me.Txtmaint.Size = New System.Drawing.Size(80, 20)
+        Me.Txtmaint.TabIndex = 19
+        '
+        'Buttsitereset
+        '
+        Me.Buttsitereset.Location = New System.Drawing.Point(290, 330)
+        Me.Buttsitereset.Name = "Buttsitereset"
+        Me.Buttsitereset.Size = New System.Drawing.Size(110, 25)
+        Me.Buttsitereset.TabIndex = 20
+        Me.Buttsitereset.Text = "Reset Defaults"
+        '
+        'Othertab
+        '
+        Me.Othertab.Controls.Add(Me.PickUnitBox)
+        Me.Othertab.Controls.Add(Me.HDplus)
+        Me.Othertab.Controls.Add(Me.HDPreCheck)
+        Me.Othertab.Controls.Add(Me.HDSizelbl)
+        Me.Othertab.Controls.Add(Me.HDPreCombo)
+        Me.Othertab.Controls.Add(Me.Scalebox)
+        Me.Othertab.Controls.Add(Me.Finesbox)
+        Me.Othertab.Controls.Add(Me.HSLabbox)
+        Me.Othertab.Controls.Add(Me.Filterbox)
+        Me.Othertab.Controls.Add(Me.HFHDBox)
+        Me.Othertab.Location = New System.Drawing.Point(4, 22)
+        Me.Othertab.Name = "Othertab"
+        Me.Othertab.Size = New System.Drawing.Size(792, 474)
+        Me.Othertab.TabIndex = 2
+        Me.Othertab.Text = "Other"
+        '
+        'PickUnitBox
+        '
+        Me.PickUnitBox.Controls.Add(Me.ListBox2)
+        Me.PickUnitBox.Location = New System.Drawing.Point(10, 10)
+        Me.PickUnitBox.Name = "PickUnitBox"
+        Me.PickUnitBox.Size = New System.Drawing.Size(180, 200)
+        Me.PickUnitBox.TabIndex = 0
+        Me.PickUnitBox.TabStop = False
+        Me.PickUnitBox.Text = "Unit to Design"
+        '
+        'ListBox2
+        '
+        Me.ListBox2.Location = New System.Drawing.Point(10, 20)
+        Me.ListBox2.Name = "ListBox2"
+        Me.ListBox2.Size = New System.Drawing.Size(160, 170)
+        Me.ListBox2.TabIndex = 0
+        '
+        'HDplus
+        '
+        Me.HDplus.Controls.Add(Me.Label41)
+        Me.HDplus.Controls.Add(Me.HDModel1)
+        Me.HDplus.Controls.Add(Me.CustInsbox)
+        Me.HDplus.Controls.Add(Me.Label40)
+        Me.HDplus.Controls.Add(Me.Insertbox)
+        Me.HDplus.Controls.Add(Me.ChkInlets)
+        Me.HDplus.Location = New System.Drawing.Point(200, 10)
+        Me.HDplus.Name = "HDplus"
+        Me.HDplus.Size = New System.Drawing.Size(260, 150)
+        Me.HDplus.TabIndex = 1
+        Me.HDplus.TabStop = False
+        Me.HDplus.Text = "Unit"
+        '
+        'Label41
+        '
+        Me.Label41.Location = New System.Drawing.Point(10, 22)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(60, 20)
+        Me.Label41.TabIndex = 0
+        Me.Label41.Text = "Model"
+        '
+        'HDModel1
+        '
+        Me.HDModel1.Location = New System.Drawing.Point(80, 22)
+        Me.HDModel1.Name = "HDModel1"
+        Me.HDModel1.Size = New System.Drawing.Size(120, 20)
+        Me.HDModel1.TabIndex = 1
+        '
+        'CustInsbox
+        '
+        Me.CustInsbox.Location = New System.Drawing.Point(10, 50)
+        Me.CustInsbox.Name = "CustInsbox"
+        Me.CustInsbox.Size = New System.Drawing.Size(200, 20)
+        Me.CustInsbox.TabIndex = 2
+        Me.CustInsbox.Text = "Custom Insert"
+        '
+        'Label40
+        '
+        Me.Label40.Location = New System.Drawing.Point(10, 80)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(60, 20)
+        Me.Label40.TabIndex = 3
+        Me.Label40.Text = "Insert"
+        Me.Label40.Visible = False
+        '
+        'Insertbox
+        '
+        Me.Insertbox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Insertbox.Location = New System.Drawing.Point(80, 77)
+        Me.Insertbox.Name = "Insertbox"
+        Me.Insertbox.Size = New System.Drawing.Size(120, 21)
+        Me.Insertbox.TabIndex = 4
+        Me.Insertbox.Visible = False
+        '
+        'ChkInlets
+        '
+        Me.ChkInlets.Location = New System.Drawing.Point(10, 112)
+        Me.ChkInlets.Name = "ChkInlets"
+        Me.ChkInlets.Size = New System.Drawing.Size(200, 20)
+        Me.ChkInlets.TabIndex = 5
+        Me.ChkInlets.Text = "Multiple Inlet Pipes"
+        '
+        'HDPreCheck
+        '
+        Me.HDPreCheck.Location = New System.Drawing.Point(470, 15)
+        Me.HDPreCheck.Name = "HDPreCheck"
+        Me.HDPreCheck.Size = New System.Drawing.Size(200, 20)
+        Me.HDPreCheck.TabIndex = 2
+        Me.HDPreCheck.Text = "HD Pre-treatment"
+        '
+        'HDSizelbl
+        '
+        Me.HDSizelbl.Location = New System.Drawing.Point(470, 45)
+        Me.HDSizelbl.Name = "HDSizelbl"
+        Me.HDSizelbl.Size = New System.Drawing.Size(60, 20)
+        Me.HDSizelbl.TabIndex = 3
+        Me.HDSizelbl.Text = "HD Size"
+        Me.HDSizelbl.Visible = False
+        '
+        'HDPreCombo
+        '
+        Me.HDPreCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.HDPreCombo.Location = New System.Drawing.Point(540, 42)
+        Me.HDPreCombo.Name = "HDPreCombo"
+        Me.HDPreCombo.Size = New System.Drawing.Size(120, 21)
+        Me.HDPreCombo.TabIndex = 4
+        Me.HDPreCombo.Visible = False
+        '
+        'Scalebox
+        '
+        Me.Scalebox.Controls.Add(Me.Regresschk)
+        Me.Scalebox.Location = New System.Drawing.Point(470, 75)
+        Me.Scalebox.Name = "Scalebox"
+        Me.Scalebox.Size = New System.Drawing.Size(150, 45)
+        Me.Scalebox.TabIndex = 5
+        Me.Scalebox.TabStop = False
+        Me.Scalebox.Text = "Distribution"
+        Me.Scalebox.Visible = False
+        '
+        'Regresschk
+        '
+        Me.Regresschk.Location = New System.Drawing.Point(10, 18)
+        Me.Regresschk.Name = "Regresschk"
+        Me.Regresschk.Size = New System.Drawing.Size(130, 20)
+        Me.Regresschk.TabIndex = 0
+        Me.Regresschk.Text = "Log Regression"
+        '
+        'Finesbox
+        '
+        Me.Finesbox.Controls.Add(Me.SAchkbox)
+        Me.Finesbox.Location = New System.Drawing.Point(470, 125)
+        Me.Finesbox.Name = "Finesbox"
+        Me.Finesbox.Size = New System.Drawing.Size(150, 45)
+        Me.Finesbox.TabIndex = 6
+        Me.Finesbox.TabStop = False
+        Me.Finesbox.Text = "Fines"
+        Me.Finesbox.Visible = False
+        '
+        'SAchkbox
+        '
+        Me.SAchkbox.Location = New System.Drawing.Point(10, 18)
+        Me.SAchkbox.Name = "SAchkbox"
+        Me.SAchkbox.Size = New System.Drawing.Size(130, 20)
+        Me.SAchkbox.TabIndex = 0
+        Me.SAchkbox.Text = "PSA Distribution"
+        '
+        'HSLabbox
+        '
+        Me.HSLabbox.Location = New System.Drawing.Point(630, 75)
+        Me.HSLabbox.Name = "HSLabbox"
+        Me.HSLabbox.Size = New System.Drawing.Size(150, 95)
+        Me.HSLabbox.TabIndex = 7
+        Me.HSLabbox.TabStop = False
+        Me.HSLabbox.Text = "Lab Data"
+        Me.HSLabbox.Visible = False
+        '
+        'Filterbox
+        '
+        Me.Filterbox.Controls.Add(Me.TsTextBox)
+        Me.Filterbox.Controls.Add(Me.HFFlowtxt)
+        Me.Filterbox.Location = New System.Drawing.Point(200, 170)
+        Me.Filterbox.Name = "Filterbox"
+        Me.Filterbox.Size = New System.Drawing.Size(260, 80)
+        Me.Filterbox.TabIndex = 8
+        Me.Filterbox.TabStop = False
+        Me.Filterbox.Text = "Filter"
+        '
+        'TsTextBox
+        '
+        Me.TsTextBox.Location = New System.Drawing.Point(130, 20)
+        Me.TsTextBox.Name = "TsTextBox"
+        Me.TsTextBox.Size = New System.Drawing.Size(80, 20)
+        Me.TsTextBox.TabIndex = 0
+        '
+        'HFFlowtxt
+        '
+        Me.HFFlowtxt.Location = New System.Drawing.Point(130, 48)
+        Me.HFFlowtxt.Name = "HFFlowtxt"
+        Me.HFFlowtxt.Size = New System.Drawing.Size(80, 20)
+        Me.HFFlowtxt.TabIndex = 1
+        '
+        'HFHDBox
+        '
+        Me.HFHDBox.Controls.Add(Me.HFlbl)
+        Me.HFHDBox.Controls.Add(Me.HFQ)
+        Me.HFHDBox.Controls.Add(Me.HFTSS)
+        Me.HFHDBox.Controls.Add(Me.HDlbl)
+        Me.HFHDBox.Controls.Add(Me.HDQ)
+        Me.HFHDBox.Controls.Add(Me.HDTSS)
+        Me.HFHDBox.Controls.Add(Me.HDHFTot)
+        Me.HFHDBox.Controls.Add(Me.TotHFHDQ)
+        Me.HFHDBox.Controls.Add(Me.TotHFHDTSS)
+        Me.HFHDBox.Location = New System.Drawing.Point(470, 180)
+        Me.HFHDBox.Name = "HFHDBox"
+        Me.HFHDBox.Size = New System.Drawing.Size(310, 110)
+        Me.HFHDBox.TabIndex = 9
+        Me.HFHDBox.TabStop = False
+        Me.HFHDBox.Text = "Results"
+        Me.HFHDBox.Visible = False
+        '
+        'HFlbl
+        '
+        Me.HFlbl.Location = New System.Drawing.Point(10, 20)
+        Me.HFlbl.Name = "HFlbl"
+        Me.HFlbl.Size = New System.Drawing.Size(100, 20)
+        Me.HFlbl.TabIndex = 0
+        '
+        'HFQ
+        '
+        Me.HFQ.Location = New System.Drawing.Point(110, 20)
+        Me.HFQ.Name = "HFQ"
+        Me.HFQ.Size = New System.Drawing.Size(95, 20)
+        Me.HFQ.TabIndex = 1
+        '
+        'HFTSS
+        '
+        Me.HFTSS.Location = New System.Drawing.Point(205, 20)
+        Me.HFTSS.Name = "HFTSS"
+        Me.HFTSS.Size = New System.Drawing.Size(95, 20)
+        Me.HFTSS.TabIndex = 2
+        '
+        'HDlbl
+        '
+        Me.HDlbl.Location = New System.Drawing.Point(10, 50)
+        Me.HDlbl.Name = "HDlbl"
+        Me.HDlbl.Size = New System.Drawing.Size(100, 20)
+        Me.HDlbl.TabIndex = 3
+        '
+        'HDQ
+        '
+        Me.HDQ.Location = New System.Drawing.Point(110, 50)
+        Me.HDQ.Name = "HDQ"
+        Me.HDQ.Size = New System.Drawing.Size(95, 20)
+        Me.HDQ.TabIndex = 4
+        '
+        'HDTSS
+        '
+        Me.HDTSS.Location = New System.Drawing.Point(205, 50)
+        Me.HDTSS.Name = "HDTSS"
+        Me.HDTSS.Size = New System.Drawing.Size(95, 20)
+        Me.HDTSS.TabIndex = 5
+        '
+        'HDHFTot
+        '
+        Me.HDHFTot.Location = New System.Drawing.Point(10, 80)
+        Me.HDHFTot.Name = "HDHFTot"
+        Me.HDHFTot.Size = New System.Drawing.Size(100, 20)
+        Me.HDHFTot.TabIndex = 6
+        Me.HDHFTot.Text = "Total"
+        '
+        'TotHFHDQ
+        '
+        Me.TotHFHDQ.Location = New System.Drawing.Point(110, 80)
+        Me.TotHFHDQ.Name = "TotHFHDQ"
+        Me.TotHFHDQ.Size = New System.Drawing.Size(95, 20)
+        Me.TotHFHDQ.TabIndex = 7
+        '
+        'TotHFHDTSS
+        '
+        Me.TotHFHDTSS.Location = New System.Drawing.Point(205, 80)
+        Me.TotHFHDTSS.Name = "TotHFHDTSS"
+        Me.TotHFHDTSS.Size = New System.Drawing.Size(95, 20)
+        Me.TotHFHDTSS.TabIndex = 8
+        '
+        'Dimtab
+        '
+        Me.Dimtab.Controls.Add(Me.DimensionGridView)
+        Me.Dimtab.Location = New System.Drawing.Point(4, 22)
+        Me.Dimtab.Name = "Dimtab"
+        Me.Dimtab.Size = New System.Drawing.Size(792, 474)
+        Me.Dimtab.TabIndex = 3
+        Me.Dimtab.Text = "Dimensions"
+        '
+        'DimensionGridView
+        '
+        Me.DimensionGridView.AllowUserToAddRows = False
+        Me.DimensionGridView.AllowUserToDeleteRows = False
+        Me.DimensionGridView.AutoGenerateColumns = False
+        Me.DimensionGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ModelDataGridViewTextBoxColumn1, Me.DiamDataGridViewTextBoxColumn, Me.DepthDataGridViewTextBoxColumn, Me.OilDataGridViewTextBoxColumn, Me.SedimentDataGridViewTextBoxColumn, Me.TotalVolumeDataGridViewTextBoxColumn})
+        Me.DimensionGridView.DataMember = "Dimtable"
+        Me.DimensionGridView.DataSource = Me.Dimdata
+        Me.DimensionGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DimensionGridView.Name = "DimensionGridView"
+        Me.DimensionGridView.ReadOnly = True
+        Me.DimensionGridView.TabIndex = 0
+        '
+        'ModelDataGridViewTextBoxColumn1
+        '
+        Me.ModelDataGridViewTextBoxColumn1.DataPropertyName = "Model"
+        Me.ModelDataGridViewTextBoxColumn1.HeaderText = "Model"
+        Me.ModelDataGridViewTextBoxColumn1.Name = "ModelDataGridViewTextBoxColumn1"
+        '
+        'DiamDataGridViewTextBoxColumn
+        '
+        Me.DiamDataGridViewTextBoxColumn.DataPropertyName = "Diameter"
+        Me.DiamDataGridViewTextBoxColumn.Name = "DiamDataGridViewTextBoxColumn"
+        '
+        'DepthDataGridViewTextBoxColumn
+        '
+        Me.DepthDataGridViewTextBoxColumn.DataPropertyName = "Depth"
+        Me.DepthDataGridViewTextBoxColumn.Name = "DepthDataGridViewTextBoxColumn"
+        '
+        'OilDataGridViewTextBoxColumn
+        '
+        Me.OilDataGridViewTextBoxColumn.DataPropertyName = "Floatables"
+        Me.OilDataGridViewTextBoxColumn.Name = "OilDataGridViewTextBoxColumn"
+        '
+        'SedimentDataGridViewTextBoxColumn
+        '
+        Me.SedimentDataGridViewTextBoxColumn.DataPropertyName = "Sediment"
+        Me.SedimentDataGridViewTextBoxColumn.Name = "SedimentDataGridViewTextBoxColumn"
+        '
+        'TotalVolumeDataGridViewTextBoxColumn
+        '
+        Me.TotalVolumeDataGridViewTextBoxColumn.DataPropertyName = "Total"
+        Me.TotalVolumeDataGridViewTextBoxColumn.Name = "TotalVolumeDataGridViewTextBoxColumn"
+        '
+        'Dimdata
+        '
+        Me.Dimdata.DataSetName = "Dimdata"
+        Me.Dimdata.Tables.AddRange(New System.Data.DataTable() {Me.Dimtable})
+        '
+        'Dimtable
+        '
+        Me.Dimtable.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn19, Me.DataColumn20, Me.DataColumn21, Me.DataColumn22, Me.DataColumn23, Me.DataColumn24})
+        Me.Dimtable.TableName = "Dimtable"
+        '
+        'DataColumn19
+        '
+        Me.DataColumn19.ColumnName = "Model"
+        '
+        'DataColumn20
+        '
+        Me.DataColumn20.ColumnName = "Diameter"
+        '
+        'DataColumn21
+        '
+        Me.DataColumn21.ColumnName = "Depth"
+        '
+        'DataColumn22
+        '
+        Me.DataColumn22.ColumnName = "Floatables"
+        '
+        'DataColumn23
+        '
+        Me.DataColumn23.ColumnName = "Sediment"
+        '
+        'DataColumn24
+        '
+        Me.DataColumn24.ColumnName = "Total"
+        '
+        'CADTab
+        '
+        Me.CADTab.Controls.Add(Me.PictureBoxcad)
+        Me.CADTab.Location = New System.Drawing.Point(4, 22)
+        Me.CADTab.Name = "CADTab"
+        Me.CADTab.Size = New System.Drawing.Size(792, 474)
+        Me.CADTab.TabIndex = 4
+        Me.CADTab.Text = "Drawing"
+        '
+        'PictureBoxcad
+        '
+        Me.PictureBoxcad.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PictureBoxcad.Name = "PictureBoxcad"
+        Me.PictureBoxcad.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBoxcad.TabIndex = 0
+        Me.PictureBoxcad.TabStop = False
+        '
+        'Lblnote
+        '
+        Me.Lblnote.ForeColor = System.Drawing.Color.Black
+        Me.Lblnote.Location = New System.Drawing.Point(12, 558)
+        Me.Lblnote.Name = "Lblnote"
+        Me.Lblnote.Size = New System.Drawing.Size(776, 36)
+        Me.Lblnote.TabIndex = 3
+        Me.Lblnote.Text = "Note: Results vary significantly based on particle size distribution"
+        '
+        'Ixralia
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.Controls.Add(Me.Lblnote)
+        Me.Controls.Add(Me.Maintab)
+        Me.Controls.Add(Me.IconsToolstrip)
+        Me.Controls.Add(Me.Menustrip1)
+        Me.MainMenuStrip = Me.Menustrip1
+        Me.Name = "Ixralia"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Ixralia Sizing Program"
+        Me.Menustrip1.ResumeLayout(False)
+        Me.Menustrip1.PerformLayout()
+        Me.IconsToolstrip.ResumeLayout(False)
+        Me.IconsToolstrip.PerformLayout()
+        Me.Maintab.ResumeLayout(False)
+        Me.Generaltab.ResumeLayout(False)
+        Me.Generaltab.PerformLayout()
+        Me.GroupBoxunits.ResumeLayout(False)
+        Me.Pipebox.ResumeLayout(False)
+        Me.Pipebox.PerformLayout()
+        Me.Areatab.ResumeLayout(False)
+        Me.Areatab.PerformLayout()
+        Me.Othertab.ResumeLayout(False)
+        Me.PickUnitBox.ResumeLayout(False)
+        Me.HDplus.ResumeLayout(False)
+        Me.Scalebox.ResumeLayout(False)
+        Me.Finesbox.ResumeLayout(False)
+        Me.Filterbox.ResumeLayout(False)
+        Me.Filterbox.PerformLayout()
+        Me.HFHDBox.ResumeLayout(False)
+        Me.Dimtab.ResumeLayout(False)
+        CType(Me.DimensionGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Dimdata, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Dimtable, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CADTab.ResumeLayout(False)
+        CType(Me.PictureBoxcad, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
 #End Region
 
 End Class

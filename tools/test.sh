@@ -1,0 +1,7 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono on a virtual display.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests -c Release -nologo -v q
+bash tools/pdf-printer.sh
+MONO_IOMAP=all xvfb-run -a mono tests/bin/Release/net48/Ixralia.Tests.exe
