@@ -2,6 +2,20 @@ Partial Public Class Ixralia
 
     Inherits System.Windows.Forms.Form
 
+    Private Sub Ixralia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Changeunits()
+        Txttitle1.Text = Title1
+        Txttitle2.Text = Title2
+        Listmodels()
+    End Sub
+
+    Private Sub Listmodels()
+        ListBox2.Items.Clear()
+        For imod As Integer = 1 To Nmodel
+            ListBox2.Items.Add(Model(imod))
+        Next
+    End Sub
+
     Private Sub Inerror(ByVal arg As String)
         MessageBox.Show("The value entered for " & arg & " is not a valid number", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
@@ -48,6 +62,68 @@ Partial Public Class Ixralia
         ChkUS.Checked = (Metric = 0)
         Chkmetric.Checked = (Metric = 1)
         Depchange()
+    End Sub
+
+    Private Sub ChkUS_CheckedChanged(sender As Object, e As EventArgs) Handles ChkUS.CheckedChanged
+        Setunits(IIf(ChkUS.Checked, 0, 1))
+    End Sub
+
+    Private Sub Chkmetric_CheckedChanged(sender As Object, e As EventArgs) Handles Chkmetric.CheckedChanged
+        Setunits(IIf(Chkmetric.Checked, 1, 0))
+    End Sub
+
+    Private Sub Setunits(ByVal units As Integer)
+        ' The values are converted only when the unit system really changes; Changeunits sets
+        ' both boxes, whose handlers then find nothing left to do.
+        If units = LMetric Then Return
+        Metric = units
+        Changeunits()
+        Listmodels()
+    End Sub
+
+    Private Sub Txtdinpipe_TextChanged(sender As Object, e As EventArgs) Handles Txtdinpipe.TextChanged
+        Inputsub(Txtdinpipe.Text, Dinpipe, "Pipe Diameter")
+        ' Units takes 25 mm to the inch for pipes.
+        If Metric = 0 Then
+            Dpipeft = Dinpipe / 12
+        Else
+            Dpipeft = Dinpipe / 25 / 12
+        End If
+        Qcheck()
+    End Sub
+
+    Private Sub Txtpslope_TextChanged(sender As Object, e As EventArgs) Handles Txtpslope.TextChanged
+        Inputsub(Txtpslope.Text, PSlope, "Pipe Slope")
+        Qcheck()
+    End Sub
+
+    Private Sub Peaktxt_TextChanged(sender As Object, e As EventArgs) Handles Peaktxt.TextChanged
+        ' QUS is kept in cfs in both systems; a metric entry is in m3/s.
+        Dim Qconv As Single = IIf(Metric = 1, 35.315, 1)
+        Dim Qshown As Single = QUS / Qconv
+        Inputsub(Peaktxt.Text, Qshown, "Design Peak Flow")
+        QUS = Qshown * Qconv
+    End Sub
+
+    Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
+        If ListBox2.SelectedIndex < 0 Then Return
+        RecSize = ListBox2.SelectedIndex + 1
+        HDModel1.Text = ListBox2.Text
+        Fillbox()
+        HDinsert = 0
+        If CustInsbox.Checked Then
+            ' Unchecking runs the size checks for the unit's own size.
+            CustInsbox.Checked = False
+        Else
+            Resizeinsert()
+        End If
+    End Sub
+
+    Private Sub Insertbox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Insertbox.SelectedIndexChanged
+        If Insertbox.SelectedIndex < 0 Then Return
+        Custinsert = Insertbox.Text
+        Insertchg()
+        If HDinsert <> 9 Then Resizeinsert()
     End Sub
 
     Private Sub HydError()

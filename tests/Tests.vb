@@ -102,4 +102,190 @@ Public Class Tests
         Eq("Ixralia Sizing Program|Version 5.8|Copyright Ixralia, LLC, 2023", about)
     End Sub
 
+    Private Shared Function ModelLabel(f As Ixralia) As Label
+        Return CType(f.Controls.Find("HDModel1", True)(0), Label)
+    End Function
+
+    Public Shared Sub SiteInputs_LandInTheirValuesRefuseTextAndClearTheChosenSize()
+        Dim f As Ixralia = OpenMain(0)
+        f.Txtslope.Text = "3"
+        Near(3, Slope)
+        Near(0.03, WashWeights(4), 0.0001)
+        Dim boxes As TextBox() = {f.Txtimpn, f.Txtpervn, f.Txtimpdep, f.Txtpervdep, f.Txtmaxinf, f.Txtmininf, f.Txtinfdecay, f.Txtinfregen}
+        For i As Integer = 0 To boxes.Length - 1
+            boxes(i).Text = "0.7"
+            Near(0.7, WashWeights(i + 5), 0.0001)
+        Next
+        f.Txtmaint.Text = "0.7"
+        Near(0.7, Imaint, 0.0001)
+        f.Txtimpdep.Text = "abc"
+        f.Txtimpdep.Text = ""
+        f.Txtimpdep.Text = "."
+        Eq("Input Error: The value entered for Impervious Depression Storage is not a valid number", String.Join(vbLf, Watch.Boxes))
+        Near(0.7, WashWeights(7), 0.0001)
+        f.ListBox2.SelectedIndex = 1
+        Eq(2, RecSize)
+        Eq("HS 4", ModelLabel(f).Text)
+        f.Txtimpn.Text = "0.02"
+        Eq(0, RecSize)
+        Eq("", ModelLabel(f).Text)
+        Eq(-1, f.ListBox2.SelectedIndex)
+    End Sub
+
+    Public Shared Sub Titles_ShowOnOpeningAndFollowTheBoxes()
+        Dim f As Ixralia = OpenMain(0)
+        Eq("Ixralia Sizing Program V. 5.8", f.Txttitle1.Text)
+        Eq("Copyright Ixralia, LLC, 2023", f.Txttitle2.Text)
+        f.Txttitle1.Text = "Main Street"
+        f.Txttitle2.Text = "Outfall 3"
+        Eq("Main Street", Title1)
+        Eq("Outfall 3", Title2)
+    End Sub
+
+    Public Shared Sub Reset_ShowsTheSiteDefaultsInEitherUnitSystem()
+        Dim f As Ixralia = OpenMain(0)
+        f.Maintab.SelectedTab = f.Areatab
+        f.Txtimpn.Text = "0.03"
+        f.Txtimpdep.Text = "0.5"
+        f.Txtmaxinf.Text = "9"
+        f.Buttsitereset.PerformClick()
+        Eq("0.015|0.02|2.5", f.Txtimpn.Text & "|" & f.Txtimpdep.Text & "|" & f.Txtmaxinf.Text)
+        f.Chkmetric.Checked = True
+        f.Txtimpdep.Text = "3"
+        f.Buttsitereset.PerformClick()
+        Eq("0.508", f.Txtimpdep.Text)
+    End Sub
+
+    Public Shared Sub Units_ConvertAndShowTheValuesAndLabelsBothWays()
+        Dim f As Ixralia = OpenMain(0)
+        Eq("Impervious Depression Storage (in)", f.Lblimpdep.Text)
+        f.Chkmetric.Checked = True
+        Eq(1, Metric)
+        Eq(False, f.ChkUS.Checked)
+        Eq("0.508|63.5", f.Txtimpdep.Text & "|" & f.Txtmaxinf.Text)
+        Eq("Impervious Depression Storage (mm)", f.Lblimpdep.Text)
+        Eq("Maximum Infiltration Rate (mm/hr)", f.Lblmaxinf.Text)
+        Eq("Design Peak Flow (m3/s)", f.Lblpeak.Text)
+        Eq("Diameter (m)", f.DiamDataGridViewTextBoxColumn.HeaderText)
+        Eq("Unavailable", f.ListBox2.Items(0))
+        f.ChkUS.Checked = True
+        Eq(0, Metric)
+        Eq(False, f.Chkmetric.Checked)
+        Eq("0.02|2.5", f.Txtimpdep.Text & "|" & f.Txtmaxinf.Text)
+        Eq("Pipe Diameter (in)", f.Lblpipe.Text)
+        Eq("Total (gal)", f.TotalVolumeDataGridViewTextBoxColumn.HeaderText)
+    End Sub
+
+    Private Shared Function Row(f As Ixralia, i As Integer) As String
+        Return String.Join(" | ", f.Dimtable.Rows(i).ItemArray)
+    End Function
+
+    Public Shared Sub DimensionTable_ListsEachModelForTheProductAndUnits()
+        Dim f As Ixralia = OpenMain(0)
+        Eq(8, f.DimensionGridView.Rows.Count)
+        Eq("HS 3 | 3 | 3.5 | 49 | 15 | 185", Row(f, 0))
+        Eq("HS 12 | 12 | 11 | 1893 | 839 | 9306", Row(f, 7))
+        f.Chkmetric.Checked = True
+        Eq("Unavailable", f.Dimtable.Rows(0)(0))
+        Eq("HS 4 | 1.22 | 1.22", String.Join(" | ", f.Dimtable.Rows(1).ItemArray.Take(3)))
+        f = OpenMain(1)
+        Eq("HD 3 | 3 | 4 | 33 | 17 | 212", Row(f, 0))
+    End Sub
+
+    ' Runs before the HD flow checks, which leave ipage at 1 for the rest of the program's run.
+    Public Shared Sub PipeSizeCheck_WarnsWhenThePipeIsTooLargeForTheUnit()
+        Dim f As Ixralia = OpenMain(0)
+        f.Txtdinpipe.Text = "24"
+        f.ListBox2.SelectedIndex = 0
+        Eq(1, Watch.Boxes.Count)
+        Check(Watch.Boxes(0).StartsWith("Pipe Size Error: The pipe diameter (24 in) is too large for the HS 3 (Max = 18 in)."), Watch.Boxes(0))
+        Eq(Color.Red, f.Lblnote.ForeColor)
+        Eq("The pipe diameter of 24 inches is too large for the HS 3", f.Lblnote.Text)
+        Eq(f.Othertab, f.Maintab.SelectedTab)
+        f.ListBox2.SelectedIndex = 1
+        Eq(1, Watch.Boxes.Count)
+        Eq(Color.Black, f.Lblnote.ForeColor)
+        Eq("Note: Results vary significantly based on particle size distribution", f.Lblnote.Text)
+    End Sub
+
+    Public Shared Sub HDFlowChecks_WarnForTheDesignFlowOrTheFullPipeFlow()
+        Dim f As Ixralia = OpenMain(1)
+        f.Peaktxt.Text = "15"
+        f.ListBox2.SelectedIndex = 2
+        Check(Watch.Boxes(0).StartsWith("Pipe Flow Warning: Please call Ixralia regarding a flow of 15"), Watch.Boxes(0))
+        Eq(Flag(4), f.Lblnote.Text.Trim())
+        Check(f.Lblnote.Text.EndsWith("cfs in the HD 5"), f.Lblnote.Text)
+        ' Weir 2.5 ft at 15 cfs: (15 / (3.33 x 2.5))^(2/3) = 1.481 ft.
+        Near(17.77, HDhdloss(3))
+        Near(17.77, HLPeak)
+        f.Peaktxt.Text = "0"
+        f.Txtdinpipe.Text = "24"
+        f.Txtpslope.Text = "1"
+        Near(22.6, Qful, 0.1)
+        f.ListBox2.SelectedIndex = 2
+        Eq(2, Watch.Boxes.Count)
+        Check(Watch.Boxes(1).Contains("cfs (full pipe flow) in the HD 5"), Watch.Boxes(1))
+    End Sub
+
+    Public Shared Sub CustomInsert_ChecksTheUnitWithTheInsertsValues()
+        Dim f As Ixralia = OpenMain(1)
+        f.Peaktxt.Text = "15"
+        f.ListBox2.SelectedIndex = 2
+        Eq("HD 4|HD 5|HD 6", String.Join("|", f.Insertbox.Items.Cast(Of String)))
+        f.CustInsbox.Checked = True
+        f.Insertbox.SelectedIndex = 2
+        Eq("HD 6", Custinsert)
+        Eq(1, HDinsert)
+        Eq(1, Watch.Boxes.Count)
+        Eq(Color.Black, f.Lblnote.ForeColor)
+        f.CustInsbox.Checked = False
+        Eq(2, Watch.Boxes.Count)
+        Check(Watch.Boxes(1).StartsWith("Pipe Flow Warning"), Watch.Boxes(1))
+    End Sub
+
+    Public Shared Sub MultipleInlets_RecommendOtherUnitsForHG()
+        Dim f As Ixralia = OpenMain(3)
+        f.ChkInlets.Checked = True
+        Check(Watch.Boxes(0).StartsWith("Recommend Using HydroStorm or HydroDome: "), Watch.Boxes(0))
+        Check(Flag(6).StartsWith("Hydroguard is designed for a single inlet pipe."), Flag(6))
+        f.ChkInlets.Checked = False
+        Eq("None", Flag(6))
+    End Sub
+
+    Private Shared Function DrawingHasMiddleLine(f As Ixralia) As Boolean
+        Return CType(f.PictureBoxcad.Image, Bitmap).GetPixel(200, 150).R < 128
+    End Function
+
+    Public Shared Sub HDPretreatment_ShowsItsChoicesAndDrawing()
+        Dim f As Ixralia = OpenMain(2)
+        f.Maintab.SelectedTab = f.Othertab
+        f.HDPreCheck.Checked = True
+        Check(f.HDSizelbl.Visible AndAlso f.HDPreCombo.Visible AndAlso f.Scalebox.Visible AndAlso f.Finesbox.Visible AndAlso f.HSLabbox.Visible, "pre-treatment choices shown")
+        Eq("HD 3|HD 4|HD 5|HD 6|HD 7|HD 8|HD 10|HD 12", String.Join("|", f.HDPreCombo.Items.Cast(Of String)))
+        Eq(5, Istyle)
+        Check(f.Regresschk.Checked AndAlso f.SAchkbox.Checked, "distribution defaults checked")
+        Check(DrawingHasMiddleLine(f), "drawing 2 shown")
+        f.HDPreCombo.SelectedIndex = 2
+        Eq("HD 5", PreHDModel)
+        f.HDPreCheck.Checked = False
+        Check(Not (f.HDSizelbl.Visible OrElse f.HDPreCombo.Visible OrElse f.Scalebox.Visible OrElse f.Finesbox.Visible OrElse f.HSLabbox.Visible), "pre-treatment choices hidden")
+        Eq(4, Istyle)
+        Check(Not DrawingHasMiddleLine(f), "drawing 1 shown")
+        f.Chkmetric.Checked = True
+        f.HDPreCheck.Checked = True
+        Eq("HD 4|HD 5|HD 6|HD 8|HD 10|HD 12", String.Join("|", f.HDPreCombo.Items.Cast(Of String)))
+    End Sub
+
+    Public Shared Sub Minimise_MinimisesTheWindow()
+        Dim f As Ixralia = OpenMain(0)
+        f.ToolStripButton7.PerformClick()
+        ' The window manager takes the window down on its own time.
+        For i As Integer = 1 To 50
+            If f.WindowState = FormWindowState.Minimized Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(100)
+        Next
+        Eq(FormWindowState.Minimized, f.WindowState)
+    End Sub
+
 End Class
