@@ -225,6 +225,16 @@ Public Class Tests
         f.ListBox2.SelectedIndex = 2
         Eq(2, Watch.Boxes.Count)
         Check(Watch.Boxes(1).Contains("cfs (full pipe flow) in the HD 5"), Watch.Boxes(1))
+        ' In metric the pipe is in mm (25 to the inch), Qful in cms, and a typed flow in m3/s.
+        f.Chkmetric.Checked = True
+        Eq("600", f.Txtdinpipe.Text)
+        Near(2, Dpipeft)
+        Near(0.64, Qful)
+        f.Peaktxt.Text = "0.5"
+        Near(17.66, QUS)
+        f.ListBox2.SelectedIndex = 2
+        Check(Watch.Boxes(2).Contains("cms in the HD 5"), Watch.Boxes(2))
+        Near(503.2, HDhdloss(3), 0.5)
     End Sub
 
     Public Shared Sub CustomInsert_ChecksTheUnitWithTheInsertsValues()

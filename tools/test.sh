@@ -5,4 +5,4 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests -c Release -nologo -v q
 bash tools/pdf-printer.sh
-MONO_IOMAP=all xvfb-run -a bash -c 'openbox & sleep 1; mono tests/bin/Release/net48/Ixralia.Tests.exe'
+MONO_IOMAP=all xvfb-run -a bash -c 'openbox >/dev/null 2>&1 & sleep 1; mono tests/bin/Release/net48/Ixralia.Tests.exe'
