@@ -256,8 +256,9 @@ Public Class Tests
     Public Shared Sub MultipleInlets_RecommendOtherUnitsForHG()
         Dim f As Ixralia = OpenMain(3)
         f.ChkInlets.Checked = True
-        Check(Watch.Boxes(0).StartsWith("Recommend Using HydroStorm or HydroDome: "), Watch.Boxes(0))
-        Check(Flag(6).StartsWith("Hydroguard is designed for a single inlet pipe."), Flag(6))
+        Eq(1, Watch.Boxes.Count)
+        Check(Watch.Boxes(0).StartsWith("Recommend Using ") AndAlso Watch.Boxes(0).Contains(" is designed for a single inlet pipe."), Watch.Boxes(0))
+        Check(Flag(6).Contains(" is designed for a single inlet pipe." & vbCrLf), Flag(6))
         f.ChkInlets.Checked = False
         Eq("None", Flag(6))
     End Sub
