@@ -392,10 +392,6 @@ Partial Public Class Ixralia
         amn = 1.486 / pipen * (Dpipeft / 4) ^ (2 / 3) * (PSlope / 100) ^ 0.5
         ' Flow is area times velocity, e.g. 3.1416 sq ft x 7.20 ft/s is about 22.6 cfs.
         Qful = 3.14159 * (Dpipeft / 2) ^ 2 * amn
-        If Metric = 1 Then
-            ' Qful is in cms when metric, e.g. 22.6 cfs becomes 0.64 cms.
-            Qful = Qful / 35.315
-        End If
     End Sub
 
 End Class

@@ -139,8 +139,7 @@ Partial Public Class Ixralia
         If QUS > 0 Then
             Q = QUS
         Else
-            ' Qcheck leaves Qful in cms when metric.
-            Q = Qful * IIf(Metric = 1, 35.315, 1)
+            Q = Qful
         End If
         For imod As Integer = 1 To Nmodel
             HDhdloss(imod) = (Q / (3.33 * HDweir(imod))) ^ (2 / 3) * 12

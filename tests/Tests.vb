@@ -225,15 +225,17 @@ Public Class Tests
         f.ListBox2.SelectedIndex = 2
         Eq(2, Watch.Boxes.Count)
         Check(Watch.Boxes(1).Contains("cfs (full pipe flow) in the HD 5"), Watch.Boxes(1))
-        ' In metric the pipe is in mm (25 to the inch), Qful in cms, and a typed flow in m3/s.
+        ' In metric the pipe is in mm (25 to the inch), Qful stays in cfs, and a typed flow is in m3/s.
         f.Chkmetric.Checked = True
         Eq("600", f.Txtdinpipe.Text)
         Near(2, Dpipeft)
-        Near(0.64, Qful)
+        Near(22.6, Qful, 0.1)
+        f.ListBox2.SelectedIndex = 2
+        Check(Watch.Boxes(2).StartsWith("Pipe Flow Warning: ") AndAlso Watch.Boxes(2).Contains(".64 cms (full pipe flow) in the HD 5"), Watch.Boxes(2))
         f.Peaktxt.Text = "0.5"
         Near(17.66, QUS)
         f.ListBox2.SelectedIndex = 2
-        Check(Watch.Boxes(2).Contains("cms in the HD 5"), Watch.Boxes(2))
+        Check(Watch.Boxes(3).Contains("cms in the HD 5"), Watch.Boxes(3))
         Near(503.2, HDhdloss(3), 0.5)
     End Sub
 
