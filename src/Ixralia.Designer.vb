@@ -1084,6 +1084,7 @@ Partial Class Ixralia
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(260, 20)
         Me.Label15.TabIndex = 18
+        Me.Label15.Text = "Maintenance Intensity (in/hr)"
         '
         'Txtmaint
         '

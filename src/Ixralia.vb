@@ -47,12 +47,12 @@ Partial Public Class Ixralia
         Txtinfregen.Text = WashWeights(12)
         Txtmaint.Text = Imaint
         Txtdinpipe.Text = Dinpipe
+        Peaktxt.Text = QUS / IIf(Metric = 1, 35.315, 1)
         Lblimpdep.Text = "Impervious Depression Storage" & Depunit
         Lblpervdep.Text = "Pervious Depression Storage" & Depunit
         Lblpipe.Text = "Pipe Diameter" & Depunit
         Lblmaxinf.Text = "Maximum Infiltration Rate" & Intunit
         Lblmininf.Text = "Minimum Infiltration Rate" & Intunit
-        Label15.Text = "Maintenance Intensity" & Intunit
         Lblpeak.Text = "Design Peak Flow" & Flowunit
         DiamDataGridViewTextBoxColumn.HeaderText = "Diameter" & Widunit
         DepthDataGridViewTextBoxColumn.HeaderText = "Depth" & Widunit

@@ -157,9 +157,14 @@ Public Class Tests
     End Sub
 
     Public Shared Sub Units_ConvertAndShowTheValuesAndLabelsBothWays()
-        Dim f As Ixralia = OpenMain(0)
+        Dim f As Ixralia = OpenMain(1)
         Eq("Impervious Depression Storage (in)", f.Lblimpdep.Text)
+        f.Peaktxt.Text = "9"
         f.Chkmetric.Checked = True
+        Check(f.Peaktxt.Text.StartsWith("0.2548"), f.Peaktxt.Text)
+        Near(9, QUS, 0.0001)
+        ' Units never converts Imaint, so its label stays in in/hr.
+        Eq("Maintenance Intensity (in/hr)|12", f.Label15.Text & "|" & f.Txtmaint.Text)
         Eq(1, Metric)
         Eq(False, f.ChkUS.Checked)
         Eq("0.508|63.5", f.Txtimpdep.Text & "|" & f.Txtmaxinf.Text)
@@ -170,6 +175,8 @@ Public Class Tests
         Eq("Unavailable", f.ListBox2.Items(0))
         f.ChkUS.Checked = True
         Eq(0, Metric)
+        Eq("9", f.Peaktxt.Text)
+        Eq("Maintenance Intensity (in/hr)", f.Label15.Text)
         Eq(False, f.Chkmetric.Checked)
         Eq("0.02|2.5", f.Txtimpdep.Text & "|" & f.Txtmaxinf.Text)
         Eq("Pipe Diameter (in)", f.Lblpipe.Text)
