@@ -93,14 +93,18 @@ Partial Public Class Ixralia
         Dim Bflim As Integer
         If RecSize <= 0 Then Return
         Baffledef()
-        ' Converts tank size from ft to m and drop and baffle height from in to mm, e.g. 2 ft
-        ' becomes 0.6096 m; the conversion runs after Baffledef on the values it leaves.
+        ' Converts tank size from ft to m, and drop, baffle, outlet box and height-to-grade values
+        ' from in to mm, as Units does, e.g. 2 ft becomes 0.6096 m; the conversion runs after
+        ' Baffledef on the values it leaves.
         If Metric = 1 Then
             Bflim = Nmodel
             For icnt = 1 To Bflim
                 DTanki(icnt) = DTanki(icnt) * 0.3048
                 Drop(icnt) = Drop(icnt) * 25.4
                 Bafflh(icnt) = Bafflh(icnt) * 25.4
+                OutletBoxHeight(icnt) = OutletBoxHeight(icnt) * 25.4
+                OutletBoxWidth(icnt) = OutletBoxWidth(icnt) * 25.4
+                HeightGrade(icnt) = HeightGrade(icnt) * 25.4
             Next
         End If
         ' Slot RecSize is overwritten in place with the entries of the size HDinsert steps away,

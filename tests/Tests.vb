@@ -197,6 +197,12 @@ Public Class Tests
         Eq("HS 4 | 1.22 | 1.22", String.Join(" | ", f.Dimtable.Rows(1).ItemArray.Take(3)))
         f = OpenMain(1)
         Eq("HD 3 | 3 | 4 | 33 | 17 | 212", Row(f, 0))
+        ' A unit chosen in metric leaves every stored size in metric, so US units show the same table.
+        f.Chkmetric.Checked = True
+        f.ListBox2.SelectedIndex = 2
+        f.ChkUS.Checked = True
+        Eq("HD 3 | 3 | 4 | 33 | 17 | 212", Row(f, 0))
+        Eq("HD 5 | 5 | 5.5 | 128 | 61 | 808", Row(f, 2))
     End Sub
 
     ' Runs before the HD flow checks, which leave ipage at 1 for the rest of the program's run.
