@@ -58,7 +58,8 @@ Partial Public Class Ixralia
         DepthDataGridViewTextBoxColumn.HeaderText = "Depth" & Widunit
         OilDataGridViewTextBoxColumn.HeaderText = "Floatables" & Gallunit
         SedimentDataGridViewTextBoxColumn.HeaderText = "Sediment" & Storunit
-        TotalVolumeDataGridViewTextBoxColumn.HeaderText = "Total" & Gallunit
+        ' The total is in gallons in US units but in m3 in metric, as Baffledef and Units keep it.
+        TotalVolumeDataGridViewTextBoxColumn.HeaderText = "Total" & IIf(Metric = 1, Storunit, Gallunit)
         ChkUS.Checked = (Metric = 0)
         Chkmetric.Checked = (Metric = 1)
         Depchange()

@@ -172,6 +172,7 @@ Public Class Tests
         Eq("Maximum Infiltration Rate (mm/hr)", f.Lblmaxinf.Text)
         Eq("Design Peak Flow (m3/s)", f.Lblpeak.Text)
         Eq("Diameter (m)", f.DiamDataGridViewTextBoxColumn.HeaderText)
+        Eq("Total (m3)", f.TotalVolumeDataGridViewTextBoxColumn.HeaderText)
         Eq("Unavailable", f.ListBox2.Items(0))
         f.ChkUS.Checked = True
         Eq(0, Metric)
