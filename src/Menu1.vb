@@ -33,9 +33,7 @@ Public Class Menu1
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Call Modeldef()
 
-        If Product <> "HF" Then
-            Baffledef()
-        End If
+        Baffledef()
         Me.Close()
 
     End Sub

@@ -204,6 +204,9 @@ Public Class Tests
         f.ChkUS.Checked = True
         Eq("HD 3 | 3 | 4 | 33 | 17 | 212", Row(f, 0))
         Eq("HD 5 | 5 | 5.5 | 128 | 61 | 808", Row(f, 2))
+        ' The filter's own depth, not what the product before it left.
+        f = OpenMain(2)
+        Eq("HydroFilter | 2 | 1 |  | 0 | 24", Row(f, 0))
     End Sub
 
     ' Runs before the HD flow checks, which leave ipage at 1 for the rest of the program's run.
