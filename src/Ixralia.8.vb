@@ -221,7 +221,9 @@ Partial Public Class Ixralia
         If (Flag(1) <> "None" And Flag(1) <> Flag(5)) Or Flag(2) <> "" Then
             Lblnote.ForeColor = Color.Red
 
-            If Flag(1) <> "None" And Flag(1) <> Flag(5) Then
+            ' Flag(3) is set only for a pipe size error; CheckHD folds a flow warning into Flag(1)
+            ' as well, so Flag(1) alone can't tell the two apart.
+            If Flag(3) <> "" Then
                 If Flag(2) <> "" Then
                     Lblnote.Text = Flag(3) + vbCrLf + vbCrLf + Flag(4)
                 Else

@@ -230,7 +230,7 @@ Public Class Tests
         f.Peaktxt.Text = "15"
         f.ListBox2.SelectedIndex = 2
         Check(Watch.Boxes(0).StartsWith("Pipe Flow Warning: Please call Ixralia regarding a flow of 15"), Watch.Boxes(0))
-        Eq(Flag(4), f.Lblnote.Text.Trim())
+        Eq(Flag(4), f.Lblnote.Text)
         Check(f.Lblnote.Text.EndsWith("cfs in the HD 5"), f.Lblnote.Text)
         ' Weir 2.5 ft at 15 cfs: (15 / (3.33 x 2.5))^(2/3) = 1.481 ft.
         Near(17.77, HDhdloss(3))
