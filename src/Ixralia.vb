@@ -1,3 +1,29 @@
+Option Strict Off
+Imports System.Math
+Imports System.Data.OleDb
+Imports System.Data.Odbc
+Imports System.ComponentModel
+Imports Microsoft.VisualBasic.FileIO
+Imports Microsoft.VisualBasic
+Imports ActiveLock3_6Net.ActiveLock3_6Net.ActiveLock
+Imports System.Data.SqlClient
+Imports System.Security.AccessControl
+Imports System
+Imports VB = Microsoft.VisualBasic
+Imports SMDILib
+Imports System.Windows.Forms
+Imports System.Data
+Imports System.Windows.Forms.DataVisualization
+Imports System.Windows.Forms.DataVisualization.Charting
+Imports System.Security.Permissions
+Imports System.Threading.Thread
+Imports System.Drawing.Printing
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports AxWMPLib
+Imports System.Media
+Imports ActiveLock3_6Net
+Imports System.Data.DataRowExtensions
+
 Partial Public Class Ixralia
 
     Inherits System.Windows.Forms.Form

@@ -6,6 +6,8 @@ Partial Public Class Ixralia
     Protected WithEvents HDModel1 As System.Windows.Forms.Label
     Public WithEvents HDPreCheck As System.Windows.Forms.CheckBox
 
+#Region " Windows Form Designer generated code "
+
     ''' <summary>
     ''' InitializeComponent must run before any code touches the designer controls, which stay
     ''' Nothing until then.
@@ -28,6 +30,8 @@ Partial Public Class Ixralia
         ' and child controls, even when there is no container.
         MyBase.Dispose(disposing)
     End Sub
+
+#End Region
 
 
 #Region "General Variables"

@@ -1,4 +1,0 @@
-Partial Class Ixralia
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,6 +1,0 @@
-Imports VB = Microsoft.VisualBasic
-Imports System
-Partial Public Class Ixralia
-    Inherits System.Windows.Forms.Form
-
-End Class
