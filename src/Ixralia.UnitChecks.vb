@@ -10,12 +10,10 @@ Partial Public Class Ixralia
     Inherits System.Windows.Forms.Form
 
     Private Sub Insertchg()
-        Dim switchVariable As String
         ' 9 marks "no match"; a match sets an offset of -1, 0 or +1 from the unit's own size,
         ' which Resizeinsert adds to RecSize as an array index.
         HDinsert = 9
-        switchVariable = HDModel1.Text
-        Select Case switchVariable
+        Select Case HDModel1.Text
             Case "HD 3"
                 If Custinsert = "HD 3" Then HDinsert = 0
                 If Custinsert = "HD 4" Then HDinsert = 1
@@ -90,15 +88,13 @@ Partial Public Class Ixralia
     End Sub
 
     Private Sub Resizeinsert()
-        Dim Bflim As Integer
         If RecSize <= 0 Then Return
         Baffledef()
         ' Converts tank size from ft to m, and drop, baffle, outlet box and height-to-grade values
         ' from in to mm, as Units does, e.g. 2 ft becomes 0.6096 m; the conversion runs after
         ' Baffledef on the values it leaves.
         If Metric = 1 Then
-            Bflim = Nmodel
-            For icnt = 1 To Bflim
+            For icnt = 1 To Nmodel
                 DTanki(icnt) = DTanki(icnt) * 0.3048
                 Drop(icnt) = Drop(icnt) * 25.4
                 Bafflh(icnt) = Bafflh(icnt) * 25.4

@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Net.Mail
 Imports ActiveLock3_6NET
 Public Class register
 
@@ -21,7 +20,6 @@ Public Class register
     End Sub
 
     Private Sub regbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles regbutt.Click
-        Dim msg As New MailMessage()
         rstop = 0
         errnam = ""
         ' Each failing check overwrites errnam, so only the last failing field in this order is
