@@ -151,10 +151,10 @@ Partial Public Class Ixralia
         If Metric = 1 Then
             ' In metric mode these values are multiplied by 25.4 (mm per inch) to match metric
             ' units.
-            WashWeights(7) = WashWeights(7) * 25.4
-            WashWeights(8) = WashWeights(8) * 25.4
-            WashWeights(9) = WashWeights(9) * 25.4
-            WashWeights(10) = WashWeights(10) * 25.4
+            WatershedVars(7) = WatershedVars(7) * 25.4
+            WatershedVars(8) = WatershedVars(8) * 25.4
+            WatershedVars(9) = WatershedVars(9) * 25.4
+            WatershedVars(10) = WatershedVars(10) * 25.4
             HLAllow = HLAllow * 25.4
             For icnt = 1 To 12
                 EvaporationRates(icnt) = EvaporationRates(icnt) * 25.4
@@ -171,7 +171,7 @@ Partial Public Class Ixralia
     End Sub
 
     Private Sub Txtimpn_TextChanged(sender As Object, e As EventArgs) Handles Txtimpn.TextChanged
-        Inputsub(Txtimpn.Text, WashWeights(5), "Impervious n")
+        Inputsub(Txtimpn.Text, WatershedVars(5), "Impervious n")
     End Sub
     Public Sub Inputsub(arg1 As String, ByRef arg2 As Single, arg3 As String)
         'validate input from existing textboxes
@@ -186,37 +186,37 @@ Partial Public Class Ixralia
         End If
     End Sub
     Private Sub Txtpervn_TextChanged(sender As Object, e As EventArgs) Handles Txtpervn.TextChanged
-        Inputsub(Txtpervn.Text, WashWeights(6), "Pervious n")
+        Inputsub(Txtpervn.Text, WatershedVars(6), "Pervious n")
     End Sub
 
     Private Sub Txtimpdep_TextChanged(sender As Object, e As EventArgs) Handles Txtimpdep.TextChanged
-        Inputsub(Txtimpdep.Text, WashWeights(7), "Impervious Depression Storage")
+        Inputsub(Txtimpdep.Text, WatershedVars(7), "Impervious Depression Storage")
     End Sub
 
     Private Sub Txtpervdep_TextChanged(sender As Object, e As EventArgs) Handles Txtpervdep.TextChanged
-        Inputsub(Txtpervdep.Text, WashWeights(8), "Pervious Depression Storage")
+        Inputsub(Txtpervdep.Text, WatershedVars(8), "Pervious Depression Storage")
     End Sub
 
     Private Sub Txtmaxinf_TextChanged(sender As Object, e As EventArgs) Handles Txtmaxinf.TextChanged
-        Inputsub(Txtmaxinf.Text, WashWeights(9), "Maximum Infiltration Rate")
+        Inputsub(Txtmaxinf.Text, WatershedVars(9), "Maximum Infiltration Rate")
     End Sub
     Private Sub Txtmininf_TextChanged(sender As Object, e As EventArgs) Handles Txtmininf.TextChanged
-        Inputsub(Txtmininf.Text, WashWeights(10), "Minimum Infiltration Rate")
+        Inputsub(Txtmininf.Text, WatershedVars(10), "Minimum Infiltration Rate")
     End Sub
 
     Private Sub Txtinfdecay_TextChanged(sender As Object, e As EventArgs) Handles Txtinfdecay.TextChanged
-        Inputsub(Txtinfdecay.Text, WashWeights(11), "Infiltration Decay Rate")
+        Inputsub(Txtinfdecay.Text, WatershedVars(11), "Infiltration Decay Rate")
     End Sub
 
     Private Sub Txtinfregen_TextChanged_1(sender As Object, e As EventArgs) Handles Txtinfregen.TextChanged
-        Inputsub(Txtinfregen.Text, WashWeights(12), "Infiltration Regeneration Rate")
+        Inputsub(Txtinfregen.Text, WatershedVars(12), "Infiltration Regeneration Rate")
     End Sub
 
     Private Sub Txtslope_TextChanged(sender As Object, e As EventArgs) Handles Txtslope.TextChanged
         Inputsub(Txtslope.Text, Slope, "Slope")
         ' The slope is entered as a percent and stored as a fraction, so 2 becomes 0.02. After
         ' invalid text this uses the previous Slope.
-        WashWeights(4) = Slope / 100.0
+        WatershedVars(4) = Slope / 100.0
     End Sub
 
     Private Sub Txttitle1_TextChanged(sender As Object, e As EventArgs) Handles Txttitle1.TextChanged

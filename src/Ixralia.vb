@@ -63,14 +63,14 @@ Partial Public Class Ixralia
     Private Sub Changeunits()
         Units()
         Txtslope.Text = Slope
-        Txtimpn.Text = WashWeights(5)
-        Txtpervn.Text = WashWeights(6)
-        Txtimpdep.Text = WashWeights(7)
-        Txtpervdep.Text = WashWeights(8)
-        Txtmaxinf.Text = WashWeights(9)
-        Txtmininf.Text = WashWeights(10)
-        Txtinfdecay.Text = WashWeights(11)
-        Txtinfregen.Text = WashWeights(12)
+        Txtimpn.Text = WatershedVars(5)
+        Txtpervn.Text = WatershedVars(6)
+        Txtimpdep.Text = WatershedVars(7)
+        Txtpervdep.Text = WatershedVars(8)
+        Txtmaxinf.Text = WatershedVars(9)
+        Txtmininf.Text = WatershedVars(10)
+        Txtinfdecay.Text = WatershedVars(11)
+        Txtinfregen.Text = WatershedVars(12)
         Txtmaint.Text = Imaint
         Txtdinpipe.Text = Dinpipe
         Peaktxt.Text = QUS / IIf(Metric = 1, 35.315, 1)

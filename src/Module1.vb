@@ -230,7 +230,7 @@ Module Module1
         ByRef Outfile As String, ByVal l4 As Integer, ByRef Rainloc As String, ByVal l5 As Integer,
         ByRef Rainstate As String, ByVal l6 As Integer, ByRef Idrain As Integer, ByRef Nmodel As Integer,
         ByRef Nstor As Integer, ByRef iwn As Integer, ByRef SDiam As Single, ByRef Numps As Integer,
-        ByRef SGPS As Single, ByRef SPCT As Single, ByRef WashWeights As Single, ByRef Flowtrt As Single,
+        ByRef SGPS As Single, ByRef SPCT As Single, ByRef WatershedVars As Single, ByRef Flowtrt As Single,
         ByRef TSSrem As Single, ByRef StorQ As Single, ByRef StorV As Single, ByRef Dtanki As Single,
         ByRef TankVolumeFirst As Single, ByRef TankVolumeSecond As Single, ByRef Atank As Single,
         ByRef Sedmax As Single, ByRef Bafflh As Single, ByRef EvaporationRates As Single,
@@ -289,7 +289,7 @@ Module Module1
     Public SGPS(25) As Single
     Public StorQ(20) As Single 'Online Storage Flow rate
     Public StorV(20) As Single 'Online Storage Volume
-    Public WashWeights(12) As Single 'watershed variables
+    Public WatershedVars(12) As Single 'watershed variables
     Public EvaporationRates(12) As Single
     Public Qfact(4) As Single 'Factors for flowlength based areas
     Public Seddep(20) As Single
@@ -1050,16 +1050,16 @@ RegisterError:
         Next
         Slope = 2
         Bflow = 0
-        ' WashWeights 1 to 3 are not set here. Units keeps WashWeights(2) equal to Area.
-        WashWeights(4) = 0.02
-        WashWeights(5) = 0.015
-        WashWeights(6) = 0.25
-        WashWeights(7) = 0.02
-        WashWeights(8) = 0.2
-        WashWeights(9) = 2.5
-        WashWeights(10) = 0.4
-        WashWeights(11) = 0.00055
-        WashWeights(12) = 0.01
+        ' WatershedVars 1 to 3 are not set here. Units keeps WatershedVars(2) equal to Area.
+        WatershedVars(4) = 0.02
+        WatershedVars(5) = 0.015
+        WatershedVars(6) = 0.25
+        WatershedVars(7) = 0.02
+        WatershedVars(8) = 0.2
+        WatershedVars(9) = 2.5
+        WatershedVars(10) = 0.4
+        WatershedVars(11) = 0.00055
+        WatershedVars(12) = 0.01
         Imaint = 12
         HLAllow = 12
         defwid = 1
@@ -1108,12 +1108,12 @@ RegisterError:
                 Bypass = Bypass * 35.31467
                 Bflow = Bflow * 35.31467
                 QPeak = QPeak * 35.31467
-                WashWeights(2) = Area
-                WashWeights(1) = WashWeights(1) / 0.3048
-                WashWeights(7) = WashWeights(7) / 25.4
-                WashWeights(8) = WashWeights(8) / 25.4
-                WashWeights(9) = WashWeights(9) / 25.4
-                WashWeights(10) = WashWeights(10) / 25.4
+                WatershedVars(2) = Area
+                WatershedVars(1) = WatershedVars(1) / 0.3048
+                WatershedVars(7) = WatershedVars(7) / 25.4
+                WatershedVars(8) = WatershedVars(8) / 25.4
+                WatershedVars(9) = WatershedVars(9) / 25.4
+                WatershedVars(10) = WatershedVars(10) / 25.4
                 Elev = Elev / 0.3048
                 Gqlen = Gqlen * 32.808
                 QfactA(1) = QfactA(1) * 2.2046 / 2.471
@@ -1195,13 +1195,13 @@ RegisterError:
                 Bypass = Bypass / 35.31467
                 Bflow = Bflow / 35.31467
                 QPeak = QPeak / 35.31467
-                ' WashWeights(2) is kept equal to Area in the active units.
-                WashWeights(2) = Area
-                WashWeights(1) = WashWeights(1) * 0.3048
-                WashWeights(7) = WashWeights(7) * 25.4
-                WashWeights(8) = WashWeights(8) * 25.4
-                WashWeights(9) = WashWeights(9) * 25.4
-                WashWeights(10) = WashWeights(10) * 25.4
+                ' WatershedVars(2) is kept equal to Area in the active units.
+                WatershedVars(2) = Area
+                WatershedVars(1) = WatershedVars(1) * 0.3048
+                WatershedVars(7) = WatershedVars(7) * 25.4
+                WatershedVars(8) = WatershedVars(8) * 25.4
+                WatershedVars(9) = WatershedVars(9) * 25.4
+                WatershedVars(10) = WatershedVars(10) * 25.4
                 Elev = Elev * 0.3048
                 Gqlen = Gqlen / 32.808
                 ' 2.471 ac per ha over 2.2046 lb per kg turns lb/ac into kg/ha. For example, 25

@@ -110,11 +110,11 @@ Public Class Tests
         Dim f As Ixralia = OpenMain(0)
         f.Txtslope.Text = "3"
         Near(3, Slope)
-        Near(0.03, WashWeights(4), 0.0001)
+        Near(0.03, WatershedVars(4), 0.0001)
         Dim boxes As TextBox() = {f.Txtimpn, f.Txtpervn, f.Txtimpdep, f.Txtpervdep, f.Txtmaxinf, f.Txtmininf, f.Txtinfdecay, f.Txtinfregen}
         For i As Integer = 0 To boxes.Length - 1
             boxes(i).Text = "0.7"
-            Near(0.7, WashWeights(i + 5), 0.0001)
+            Near(0.7, WatershedVars(i + 5), 0.0001)
         Next
         f.Txtmaint.Text = "0.7"
         Near(0.7, Imaint, 0.0001)
@@ -122,7 +122,7 @@ Public Class Tests
         f.Txtimpdep.Text = ""
         f.Txtimpdep.Text = "."
         Eq("Input Error: The value entered for Impervious Depression Storage is not a valid number", String.Join(vbLf, Watch.Boxes))
-        Near(0.7, WashWeights(7), 0.0001)
+        Near(0.7, WatershedVars(7), 0.0001)
         f.ListBox2.SelectedIndex = 1
         Eq(2, RecSize)
         Eq("HS 4", ModelLabel(f).Text)
