@@ -211,8 +211,8 @@ Module Module1
     '-(slope of outflow pipe)
     Public Minpipe As Integer ' siphion pipe diameter (in mimimum)
     Public imagenull As Integer
-    Public HDinsert As Integer 'Score sheet insert for HydroDome
-    Public Custinsert As String 'Score sheet insert for custom user filename
+    Public HDinsert As Integer 'Step from the HydroDome's size to its insert: -1, 0 or 1; 9 for none
+    Public Custinsert As String 'Custom insert model chosen for the HydroDome, e.g. "HD 6"
     Public HDgo As Single 'Conditions to satisfy to go ahead and quantify a site for mass removal
     Public PreHDModel As String 'Pre HydroDome Model
     Public Q1 As Single
