@@ -335,7 +335,7 @@ Partial Class Ixralia
     Friend WithEvents HydroguardToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HydroDomeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PickUnitBox As System.Windows.Forms.GroupBox
-    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents ModelList As System.Windows.Forms.ListBox
     Friend WithEvents Unitbox As System.Windows.Forms.TextBox
     Friend WithEvents ChooseModelbutt As System.Windows.Forms.RadioButton
     Friend WithEvents ChooseTSSbutt As System.Windows.Forms.RadioButton
@@ -363,12 +363,12 @@ Partial Class Ixralia
     Friend WithEvents TimestepDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Alden As System.Windows.Forms.RadioButton
     Friend WithEvents HDplus As System.Windows.Forms.GroupBox
-    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Insertlbl As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents Insertbox As System.Windows.Forms.ComboBox
     Friend WithEvents CustInsbox As System.Windows.Forms.CheckBox
     Friend WithEvents ChkInlets As System.Windows.Forms.CheckBox
-    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMinimize As System.Windows.Forms.ToolStripButton
     Friend WithEvents HDSizelbl As System.Windows.Forms.Label
     Friend WithEvents HDPreCombo As System.Windows.Forms.ComboBox
     Friend WithEvents Label42 As System.Windows.Forms.Label
@@ -651,7 +651,7 @@ Partial Class Ixralia
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IconsToolstrip = New System.Windows.Forms.ToolStrip()
-        Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripMinimize = New System.Windows.Forms.ToolStripButton()
         Me.Maintab = New System.Windows.Forms.TabControl()
         Me.Generaltab = New System.Windows.Forms.TabPage()
         Me.Txttitle1 = New System.Windows.Forms.TextBox()
@@ -690,12 +690,12 @@ Partial Class Ixralia
         Me.Buttsitereset = New System.Windows.Forms.Button()
         Me.Othertab = New System.Windows.Forms.TabPage()
         Me.PickUnitBox = New System.Windows.Forms.GroupBox()
-        Me.ListBox2 = New System.Windows.Forms.ListBox()
+        Me.ModelList = New System.Windows.Forms.ListBox()
         Me.HDplus = New System.Windows.Forms.GroupBox()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.HDModel1 = New System.Windows.Forms.Label()
         Me.CustInsbox = New System.Windows.Forms.CheckBox()
-        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Insertlbl = New System.Windows.Forms.Label()
         Me.Insertbox = New System.Windows.Forms.ComboBox()
         Me.ChkInlets = New System.Windows.Forms.CheckBox()
         Me.HDPreCheck = New System.Windows.Forms.CheckBox()
@@ -781,17 +781,17 @@ Partial Class Ixralia
         '
         'IconsToolstrip
         '
-        Me.IconsToolstrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton7})
+        Me.IconsToolstrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMinimize})
         Me.IconsToolstrip.Location = New System.Drawing.Point(0, 24)
         Me.IconsToolstrip.Name = "IconsToolstrip"
         Me.IconsToolstrip.Size = New System.Drawing.Size(800, 25)
         Me.IconsToolstrip.TabIndex = 1
         '
-        'ToolStripButton7
+        'ToolStripMinimize
         '
-        Me.ToolStripButton7.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton7.Name = "ToolStripButton7"
-        Me.ToolStripButton7.Text = "Minimize"
+        Me.ToolStripMinimize.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripMinimize.Name = "ToolStripMinimize"
+        Me.ToolStripMinimize.Text = "Minimize"
         '
         'Maintab
         '
@@ -1121,7 +1121,7 @@ Partial Class Ixralia
         '
         'PickUnitBox
         '
-        Me.PickUnitBox.Controls.Add(Me.ListBox2)
+        Me.PickUnitBox.Controls.Add(Me.ModelList)
         Me.PickUnitBox.Location = New System.Drawing.Point(10, 10)
         Me.PickUnitBox.Name = "PickUnitBox"
         Me.PickUnitBox.Size = New System.Drawing.Size(180, 200)
@@ -1129,19 +1129,19 @@ Partial Class Ixralia
         Me.PickUnitBox.TabStop = False
         Me.PickUnitBox.Text = "Unit to Design"
         '
-        'ListBox2
+        'ModelList
         '
-        Me.ListBox2.Location = New System.Drawing.Point(10, 20)
-        Me.ListBox2.Name = "ListBox2"
-        Me.ListBox2.Size = New System.Drawing.Size(160, 170)
-        Me.ListBox2.TabIndex = 0
+        Me.ModelList.Location = New System.Drawing.Point(10, 20)
+        Me.ModelList.Name = "ModelList"
+        Me.ModelList.Size = New System.Drawing.Size(160, 170)
+        Me.ModelList.TabIndex = 0
         '
         'HDplus
         '
         Me.HDplus.Controls.Add(Me.Label41)
         Me.HDplus.Controls.Add(Me.HDModel1)
         Me.HDplus.Controls.Add(Me.CustInsbox)
-        Me.HDplus.Controls.Add(Me.Label40)
+        Me.HDplus.Controls.Add(Me.Insertlbl)
         Me.HDplus.Controls.Add(Me.Insertbox)
         Me.HDplus.Controls.Add(Me.ChkInlets)
         Me.HDplus.Location = New System.Drawing.Point(200, 10)
@@ -1174,14 +1174,14 @@ Partial Class Ixralia
         Me.CustInsbox.TabIndex = 2
         Me.CustInsbox.Text = "Custom Insert"
         '
-        'Label40
+        'Insertlbl
         '
-        Me.Label40.Location = New System.Drawing.Point(10, 80)
-        Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(60, 20)
-        Me.Label40.TabIndex = 3
-        Me.Label40.Text = "Insert"
-        Me.Label40.Visible = False
+        Me.Insertlbl.Location = New System.Drawing.Point(10, 80)
+        Me.Insertlbl.Name = "Insertlbl"
+        Me.Insertlbl.Size = New System.Drawing.Size(60, 20)
+        Me.Insertlbl.TabIndex = 3
+        Me.Insertlbl.Text = "Insert"
+        Me.Insertlbl.Visible = False
         '
         'Insertbox
         '

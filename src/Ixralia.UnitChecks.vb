@@ -287,14 +287,14 @@ Partial Public Class Ixralia
 
     Private Sub CustInsbox_CheckedChanged(sender As Object, e As EventArgs) Handles CustInsbox.CheckedChanged
         If Not CustInsbox.Checked Then
-            Label40.Visible = False
+            Insertlbl.Visible = False
             Insertbox.Visible = False
             ' Unchecking resets the offset to 0 and reruns the sizing so the tables use the unit's
             ' own size again.
             HDinsert = 0
             Resizeinsert()
         Else
-            Label40.Visible = True
+            Insertlbl.Visible = True
             Insertbox.Visible = True
         End If
 
@@ -312,7 +312,7 @@ Partial Public Class Ixralia
         End If
     End Sub
 
-    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
+    Private Sub ToolStripMinimize_Click(sender As Object, e As EventArgs) Handles ToolStripMinimize.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 

@@ -36,9 +36,9 @@ Partial Public Class Ixralia
     End Sub
 
     Private Sub Listmodels()
-        ListBox2.Items.Clear()
+        ModelList.Items.Clear()
         For imod As Integer = 1 To Nmodel
-            ListBox2.Items.Add(Model(imod))
+            ModelList.Items.Add(Model(imod))
         Next
     End Sub
 
@@ -52,7 +52,7 @@ Partial Public Class Ixralia
     Private Sub Sizeclr()
         RecSize = 0
         HDModel1.Text = ""
-        ListBox2.ClearSelected()
+        ModelList.ClearSelected()
         Lblnote.ForeColor = Color.Black
         Lblnote.Text = "Note: Results vary significantly based on particle size distribution"
     End Sub
@@ -132,10 +132,10 @@ Partial Public Class Ixralia
         QUS = Qshown * Qconv
     End Sub
 
-    Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
-        If ListBox2.SelectedIndex < 0 Then Return
-        RecSize = ListBox2.SelectedIndex + 1
-        HDModel1.Text = ListBox2.Text
+    Private Sub ModelList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ModelList.SelectedIndexChanged
+        If ModelList.SelectedIndex < 0 Then Return
+        RecSize = ModelList.SelectedIndex + 1
+        HDModel1.Text = ModelList.Text
         Fillbox()
         HDinsert = 0
         If CustInsbox.Checked Then

@@ -29,7 +29,7 @@ Partial Class Menu1
         Dim ListViewItem4 As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem("Hydroguard", 3)
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Menu1))
         Me.LabelSel = New System.Windows.Forms.Label()
-        Me.ListView1 = New System.Windows.Forms.ListView()
+        Me.ProductList = New System.Windows.Forms.ListView()
         Me.HydroStorm = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.HydroDome = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.HydroFilter = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -39,7 +39,7 @@ Partial Class Menu1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.GoButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'LabelSel
@@ -53,29 +53,29 @@ Partial Class Menu1
         Me.LabelSel.Text = "Select a Product to Design"
         Me.LabelSel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'ListView1
+        'ProductList
         '
-        Me.ListView1.BackColor = System.Drawing.SystemColors.Control
-        Me.ListView1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.HydroStorm, Me.HydroDome, Me.HydroFilter, Me.Hydroguard})
-        Me.ListView1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ListView1.FullRowSelect = True
-        Me.ListView1.HideSelection = False
+        Me.ProductList.BackColor = System.Drawing.SystemColors.Control
+        Me.ProductList.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ProductList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.HydroStorm, Me.HydroDome, Me.HydroFilter, Me.Hydroguard})
+        Me.ProductList.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProductList.FullRowSelect = True
+        Me.ProductList.HideSelection = False
         ListViewItem1.ToolTipText = "HydroDynamic Separator"
         ListViewItem2.ToolTipText = "Syphon Hood Separator"
         ListViewItem3.ToolTipText = "Filter / Infiltration"
         ListViewItem4.ToolTipText = "Hydrodynamic Separator"
-        Me.ListView1.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItem1, ListViewItem2, ListViewItem3, ListViewItem4})
-        Me.ListView1.LabelWrap = False
-        Me.ListView1.LargeImageList = Me.ImageList1
-        Me.ListView1.Location = New System.Drawing.Point(94, 113)
-        Me.ListView1.MultiSelect = False
-        Me.ListView1.Name = "ListView1"
-        Me.ListView1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.ListView1.Size = New System.Drawing.Size(584, 187)
-        Me.ListView1.SmallImageList = Me.ImageList1
-        Me.ListView1.TabIndex = 1
-        Me.ListView1.UseCompatibleStateImageBehavior = False
+        Me.ProductList.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItem1, ListViewItem2, ListViewItem3, ListViewItem4})
+        Me.ProductList.LabelWrap = False
+        Me.ProductList.LargeImageList = Me.ImageList1
+        Me.ProductList.Location = New System.Drawing.Point(94, 113)
+        Me.ProductList.MultiSelect = False
+        Me.ProductList.Name = "ProductList"
+        Me.ProductList.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ProductList.Size = New System.Drawing.Size(584, 187)
+        Me.ProductList.SmallImageList = Me.ImageList1
+        Me.ProductList.TabIndex = 1
+        Me.ProductList.UseCompatibleStateImageBehavior = False
         '
         'HydroDome
         '
@@ -134,31 +134,31 @@ Partial Class Menu1
         Me.Label4.Text = "Siphon Separator"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button1
+        'GoButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.MediumBlue
-        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.MediumBlue
-        Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.MediumSeaGreen
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.Button1.Location = New System.Drawing.Point(336, 371)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(105, 43)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "Go"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.GoButton.BackColor = System.Drawing.Color.MediumBlue
+        Me.GoButton.FlatAppearance.BorderColor = System.Drawing.Color.MediumBlue
+        Me.GoButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.MediumSeaGreen
+        Me.GoButton.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.GoButton.Location = New System.Drawing.Point(336, 371)
+        Me.GoButton.Name = "GoButton"
+        Me.GoButton.Size = New System.Drawing.Size(105, 43)
+        Me.GoButton.TabIndex = 6
+        Me.GoButton.Text = "Go"
+        Me.GoButton.UseVisualStyleBackColor = False
         '
         'Menu1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 450)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.GoButton)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.LabelSel)
-        Me.Controls.Add(Me.ListView1)
+        Me.Controls.Add(Me.ProductList)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -170,7 +170,7 @@ Partial Class Menu1
 
     End Sub
     Friend WithEvents LabelSel As System.Windows.Forms.Label
-    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents ProductList As System.Windows.Forms.ListView
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents HydroStorm As System.Windows.Forms.ColumnHeader
     Friend WithEvents HydroDome As System.Windows.Forms.ColumnHeader
@@ -180,5 +180,5 @@ Partial Class Menu1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GoButton As System.Windows.Forms.Button
 End Class

@@ -2,10 +2,10 @@ Imports System.ComponentModel
 
 Public Class Menu1
 
-    Private Sub ListView1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+    Private Sub ProductList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProductList.SelectedIndexChanged
         Dim indx As Integer
-        For icnt = 0 To ListView1.Items.Count - 1
-            If ListView1.Items(icnt).Selected = True Then
+        For icnt = 0 To ProductList.Items.Count - 1
+            If ProductList.Items(icnt).Selected = True Then
                 indx = icnt
             End If
         Next
@@ -24,8 +24,8 @@ Public Class Menu1
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        If ListView1.SelectedItems.Count = 0 Then
+    Private Sub GoButton_Click(sender As System.Object, e As System.EventArgs) Handles GoButton.Click
+        If ProductList.SelectedItems.Count = 0 Then
             MessageBox.Show("Please select a product", "No product selected", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If

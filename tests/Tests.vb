@@ -77,10 +77,10 @@ Public Class Tests
         Boot()
         Using menu As New Menu1()
             menu.Show()
-            menu.Button1.PerformClick()
+            menu.GoButton.PerformClick()
             Eq("No product selected: Please select a product", Boxes(0))
-            menu.ListView1.Items(1).Selected = True
-            menu.Button1.PerformClick()
+            menu.ProductList.Items(1).Selected = True
+            menu.GoButton.PerformClick()
         End Using
         Eq("HD", Product)
         Eq("HD 3", Model(1))
@@ -123,13 +123,13 @@ Public Class Tests
         f.Txtimpdep.Text = "."
         Eq("Input Error: The value entered for Impervious Depression Storage is not a valid number", String.Join(vbLf, Watch.Boxes))
         Near(0.7, WatershedVars(7), 0.0001)
-        f.ListBox2.SelectedIndex = 1
+        f.ModelList.SelectedIndex = 1
         Eq(2, RecSize)
         Eq("HS 4", ModelLabel(f).Text)
         f.Txtimpn.Text = "0.02"
         Eq(0, RecSize)
         Eq("", ModelLabel(f).Text)
-        Eq(-1, f.ListBox2.SelectedIndex)
+        Eq(-1, f.ModelList.SelectedIndex)
     End Sub
 
     Public Shared Sub Titles_ShowOnOpeningAndFollowTheBoxes()
@@ -173,7 +173,7 @@ Public Class Tests
         Eq("Design Peak Flow (m3/s)", f.Lblpeak.Text)
         Eq("Diameter (m)", f.DiamDataGridViewTextBoxColumn.HeaderText)
         Eq("Total (m3)", f.TotalVolumeDataGridViewTextBoxColumn.HeaderText)
-        Eq("Unavailable", f.ListBox2.Items(0))
+        Eq("Unavailable", f.ModelList.Items(0))
         f.ChkUS.Checked = True
         Eq(0, Metric)
         Eq("9", f.Peaktxt.Text)
@@ -200,7 +200,7 @@ Public Class Tests
         Eq("HD 3 | 3 | 4 | 33 | 17 | 212", Row(f, 0))
         ' A unit chosen in metric leaves every stored size in metric, so US units show the same table.
         f.Chkmetric.Checked = True
-        f.ListBox2.SelectedIndex = 2
+        f.ModelList.SelectedIndex = 2
         f.ChkUS.Checked = True
         Eq("HD 3 | 3 | 4 | 33 | 17 | 212", Row(f, 0))
         Eq("HD 5 | 5 | 5.5 | 128 | 61 | 808", Row(f, 2))
@@ -213,13 +213,13 @@ Public Class Tests
     Public Shared Sub PipeSizeCheck_WarnsWhenThePipeIsTooLargeForTheUnit()
         Dim f As Ixralia = OpenMain(0)
         f.Txtdinpipe.Text = "24"
-        f.ListBox2.SelectedIndex = 0
+        f.ModelList.SelectedIndex = 0
         Eq(1, Watch.Boxes.Count)
         Check(Watch.Boxes(0).StartsWith("Pipe Size Error: The pipe diameter (24 in) is too large for the HS 3 (Max = 18 in)."), Watch.Boxes(0))
         Eq(Color.Red, f.Lblnote.ForeColor)
         Eq("The pipe diameter of 24 inches is too large for the HS 3", f.Lblnote.Text)
         Eq(f.Othertab, f.Maintab.SelectedTab)
-        f.ListBox2.SelectedIndex = 1
+        f.ModelList.SelectedIndex = 1
         Eq(1, Watch.Boxes.Count)
         Eq(Color.Black, f.Lblnote.ForeColor)
         Eq("Note: Results vary significantly based on particle size distribution", f.Lblnote.Text)
@@ -228,7 +228,7 @@ Public Class Tests
     Public Shared Sub HDFlowChecks_WarnForTheDesignFlowOrTheFullPipeFlow()
         Dim f As Ixralia = OpenMain(1)
         f.Peaktxt.Text = "15"
-        f.ListBox2.SelectedIndex = 2
+        f.ModelList.SelectedIndex = 2
         Check(Watch.Boxes(0).StartsWith("Pipe Flow Warning: Please call Ixralia regarding a flow of 15"), Watch.Boxes(0))
         Eq(Flag(4), f.Lblnote.Text)
         Check(f.Lblnote.Text.EndsWith("cfs in the HD 5"), f.Lblnote.Text)
@@ -239,7 +239,7 @@ Public Class Tests
         f.Txtdinpipe.Text = "24"
         f.Txtpslope.Text = "1"
         Near(22.6, Qful, 0.1)
-        f.ListBox2.SelectedIndex = 2
+        f.ModelList.SelectedIndex = 2
         Eq(2, Watch.Boxes.Count)
         Check(Watch.Boxes(1).Contains("cfs (full pipe flow) in the HD 5"), Watch.Boxes(1))
         ' In metric the pipe is in mm (25 to the inch), Qful stays in cfs, and a typed flow is in m3/s.
@@ -247,11 +247,11 @@ Public Class Tests
         Eq("600", f.Txtdinpipe.Text)
         Near(2, Dpipeft)
         Near(22.6, Qful, 0.1)
-        f.ListBox2.SelectedIndex = 2
+        f.ModelList.SelectedIndex = 2
         Check(Watch.Boxes(2).StartsWith("Pipe Flow Warning: ") AndAlso Watch.Boxes(2).Contains(".64 cms (full pipe flow) in the HD 5"), Watch.Boxes(2))
         f.Peaktxt.Text = "0.5"
         Near(17.66, QUS)
-        f.ListBox2.SelectedIndex = 2
+        f.ModelList.SelectedIndex = 2
         Check(Watch.Boxes(3).Contains("cms in the HD 5"), Watch.Boxes(3))
         Near(503.2, HDhdloss(3), 0.5)
     End Sub
@@ -259,7 +259,7 @@ Public Class Tests
     Public Shared Sub CustomInsert_ChecksTheUnitWithTheInsertsValues()
         Dim f As Ixralia = OpenMain(1)
         f.Peaktxt.Text = "15"
-        f.ListBox2.SelectedIndex = 2
+        f.ModelList.SelectedIndex = 2
         Eq("HD 4|HD 5|HD 6", String.Join("|", f.Insertbox.Items.Cast(Of String)))
         f.CustInsbox.Checked = True
         f.Insertbox.SelectedIndex = 2
@@ -308,7 +308,7 @@ Public Class Tests
 
     Public Shared Sub Minimise_MinimisesTheWindow()
         Dim f As Ixralia = OpenMain(0)
-        f.ToolStripButton7.PerformClick()
+        f.ToolStripMinimize.PerformClick()
         ' The window manager takes the window down on its own time.
         For i As Integer = 1 To 50
             If f.WindowState = FormWindowState.Minimized Then Exit For

@@ -81,8 +81,8 @@ Module Watch
         Boot()
         Using menu As New Menu1()
             menu.Show()
-            menu.ListView1.Items(product).Selected = True
-            menu.Button1.PerformClick()
+            menu.ProductList.Items(product).Selected = True
+            menu.GoButton.PerformClick()
         End Using
         Dim f As New Ixralia()
         f.Show()
