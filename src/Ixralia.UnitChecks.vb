@@ -374,7 +374,7 @@ Partial Public Class Ixralia
     Private Sub HDPreCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles HDPreCombo.SelectedIndexChanged
         PreHDModel = HDPreCombo.SelectedItem.ToString
     End Sub
-    Sub HFHDFIll()
+    Sub HFHDFill()
         HFlbl.Text = "HydroFilter " + Model1
         HDlbl.Text = "HydroDome " + Model2
         HFQ.Text = Format(Flowtrt(1), "###") & " % Flow Treated"  'Update labels
