@@ -10,8 +10,7 @@ Partial Public Class Ixralia
         Dim dimrow As DataRow
 
         ' Models are indexed 1 to Nmodel. If Nmodel is zero or less, the table stays empty.
-        icnt = 1
-        While icnt <= Nmodel
+        For icnt = 1 To Nmodel
             ' This is the plan area of a circular tank, with 3.1416 standing in for pi. For
             ' example, a diameter of 4 gives 12.57.
             Atank(icnt) = 3.1416 * (diam(icnt) / 2.0F) ^ 2
@@ -141,8 +140,7 @@ Partial Public Class Ixralia
 
             End If
             DimensionGridView.Refresh()
-            icnt = icnt + 1
-        End While
+        Next
     End Sub
 
 
